@@ -1,0 +1,144 @@
+Imports System
+Imports System.ComponentModel
+Imports System.Windows.Forms
+Imports PACNET
+Imports System.IO.Ports
+
+Partial Public Class Form1
+	Inherits Form
+	''' <summary>
+	''' Handle from UART.Open, shared by every button until UART.Close releases it.
+	''' </summary>
+	Dim hPort As IntPtr
+	
+	Public Sub New()
+		'
+		' The InitializeComponent() call is required for Windows Forms designer support.
+		'
+		InitializeComponent()
+		
+		'
+		' Initialize
+		'
+		LoadComPort
+		btnClose.Enabled = false
+        
+	End Sub
+	
+	Private Sub LoadComPort()
+		Dim i As String
+		Dim PortNames As String()
+        
+		PortNames = SerialPort.GetPortNames()
+		' Names sort as text, so COM10 lands before COM2.
+		Array.Sort(PortNames)
+        	
+		For Each i In PortNames
+			' COM1 is never offered in the list, even when the machine has it.
+			If i <> "COM1"
+				cmbPort.Items.Add(i)
+			End If
+		Next i
+		
+		' With no ports listed, nothing is selected and cmbPort.Text stays empty.
+		If cmbPort.Items.Count > 0 Then
+			cmbPort.SelectedIndex = 0
+		End If
+		
+	End Sub
+	
+	Private Sub btnOpen_Click(sender As Object, e As EventArgs) Handles btnOpen.Click
+		' The library takes port and baud as one comma-joined string, e.g. "COM3,38400".
+		hPort = UART.Open(cmbPort.Text + "," + txtBuadRate.Text)
+		btnOpen.Enabled = False
+		btnClose.Enabled = True
+	End Sub
+	
+	Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+		UART.Close(hPort)
+		btnOpen.Enabled = True
+		btnClose.Enabled = False
+	End Sub
+	
+	Private Sub btnReadCnt_Click(sender As Object, e As EventArgs) Handles btnReadCnt.Click
+		Dim bRet As Boolean
+		Dim uCount As UInteger = 0
+		Dim uErr As UInteger
+		Dim i16Addr As Integer
+        
+		' Convert.ToInt16 throws on non-numeric text or values outside -32768..32767; "01" gives
+		' 1.
+		i16Addr = Convert.ToInt16(txtAddress.Text)
+        	
+		bRet = PAC_IO.ReadCNT(hPort, _
+		                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
+		                      Convert.ToInt16(txtChannel.Text), _
+		                      uCount)
+		                      
+		If bRet = False Then
+			uErr = ErrHandling.GetLastError()
+			' Shows the code's enum name, then its hex value, e.g. 255 as "0xFF".
+			MessageBox.Show(CType(uErr, ErrCode).ToString() + _
+			                ControlChars.Lf + _
+			                "Error Code: 0x" + _
+			                uErr.ToString("X"))	
+			' Leaving here keeps the previous value in the count box.
+			Exit Sub
+		End If
+		
+		txtDiValue.Text = Convert.ToString(uCount)
+	End Sub
+	
+	Private Sub btnClearCnt_Click(sender As Object, e As EventArgs) Handles btnClearCnt.Click
+		Dim bRet As Boolean
+		Dim uErr As UInteger
+		Dim i16Addr As Integer
+        
+		i16Addr = Convert.ToInt16(txtAddress.Text)
+        	
+		bRet = PAC_IO.ClearCNT(hPort, _
+		                       PAC_IO.PAC_REMOTE_IO(i16Addr), _
+		                       Convert.ToInt16(txtChannel.Text))
+		                      
+		If bRet = False Then
+			uErr = ErrHandling.GetLastError()
+			MessageBox.Show(CType(uErr, ErrCode).ToString() + _
+			                ControlChars.Lf + _
+			                "Error Code: 0x" + _
+			                uErr.ToString("X"))	
+			Exit Sub
+		End If
+		
+		MessageBox.Show("Clear Success")
+		
+	End Sub
+	
+	
+	Private Sub button3_Click(sender As Object, e As EventArgs) Handles button3.Click
+		Dim bRet As Boolean
+		Dim uCount As Integer = 0
+		Dim uErr As UInteger
+		Dim i16Addr As Integer
+        
+		i16Addr = Convert.ToInt16(txtAddress.Text)
+        	
+		bRet = PAC_IO.ReadCNTOverflow(hPort, _
+		                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
+		                      Convert.ToInt16(txtChannel.Text), _
+		                      uCount)
+		                      
+		If bRet = False Then
+			uErr = ErrHandling.GetLastError()
+			MessageBox.Show(CType(uErr, ErrCode).ToString() + _
+			                ControlChars.Lf + _
+			                "Error Code: 0x" + _
+			                uErr.ToString("X"))	
+		Else
+			txtDiValue.Text = Convert.ToString(uCount)
+		End If
+        
+        UART.Close(hPort)
+	End Sub
+
+	
+End Class

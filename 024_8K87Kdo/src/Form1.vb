@@ -1,0 +1,174 @@
+Imports PACNET
+Imports PACNET.ErrCode
+Imports PACNET.ErrHandling
+Imports PACNET.PAC_IO
+Imports PACNET.UART
+Imports PACNET.Ethernet
+''' <summary>
+''' Demo form that writes digital outputs to two modules, each set up by its own slot, channel and
+''' value controls.
+''' </summary>
+Public Class Form1
+    ''' <summary>
+    ''' Writes module 1, then module 2. A failed write on module 1 only shows a message, so module 2
+    ''' is still written. An exception while parsing module 1's input leaves both unwritten.
+    ''' </summary>
+    Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
+
+        'write DO module 1
+        Dim Slot As Integer
+        Dim Start_Channel As Integer
+        Dim hComm As IntPtr
+        Dim Result As Boolean
+        Dim Value As UInteger
+
+        ' CInt throws if the slot box is empty, and the box starts with no selection. The box also
+        ' accepts typed text outside 0 to 7.
+        Slot = CInt(Me.cmbSlot.Text)
+        ' This is passed as the channel argument, though the field is labelled as the total
+        ' channel count (default 16).
+        Start_Channel = CInt(Me.txtChannel.Text)
+        ' Parses hex text; for example, "1F" gives 31. Empty or non-hex text throws
+        ' FormatException, and more than eight hex digits throws OverflowException.
+        Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+
+        hComm = PACNET.UART.Open("")
+        Result = WriteDO(hComm, Slot, Start_Channel, Value)
+        UART.Close(hComm)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            ' An error code with no matching enum member prints as its number. "X" prints hex
+            ' without leading zeros.
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+
+        'write DO module 2
+        Slot = CInt(Me.cmbSlot2.Text)
+        Start_Channel = CInt(Me.txtChannel2.Text)
+        Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+
+        ' Module 2 gets a zero handle, not the UART handle opened for module 1.
+        Result = WriteDO(0, Slot, Start_Channel, Value)
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+    End Sub
+
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+
+        'write DO module 1
+        Dim Slot As Integer
+        Dim Start_Channel As Integer
+        Dim hComm As IntPtr
+        Dim Result As Boolean
+
+        Slot = CInt(Me.cmbSlot.Text)
+        Start_Channel = CInt(Me.txtChannel.Text)
+
+        hComm = PACNET.UART.Open("")
+        ' Clear is the same write with a value of zero; the value box is not read.
+        Result = WriteDO(hComm, Slot, Start_Channel, 0)
+        UART.Close(hComm)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+
+        'write DO module 2
+        Slot = CInt(Me.cmbSlot2.Text)
+        Start_Channel = CInt(Me.txtChannel2.Text)
+
+        Result = WriteDO(0, Slot, Start_Channel, 0)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+    End Sub
+
+
+    Private Sub btnWrite_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite_MF.Click
+        'write DO module 1
+        Dim Slot As Integer
+        Dim Start_Channel As Integer
+        Dim hComm As IntPtr
+        Dim Result As Boolean
+        Dim Value As UInteger
+
+        Slot = CInt(Me.cmbSlot.Text)
+        Start_Channel = CInt(Me.txtChannel.Text)
+        Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+
+        hComm = PACNET.UART.Open("")
+        ' Only module 1 uses WriteDO_MF; module 2 below still goes through WriteDO.
+        Result = WriteDO_MF(hComm, Slot, Start_Channel, Value)
+        UART.Close(hComm)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+
+        'write DO module 2
+        Slot = CInt(Me.cmbSlot2.Text)
+        Start_Channel = CInt(Me.txtChannel2.Text)
+        Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+
+        Result = WriteDO(0, Slot, Start_Channel, Value)
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+    End Sub
+
+    Private Sub btnClear_MF_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClear_MF.Click
+
+        'write DO module 1
+        Dim Slot As Integer
+        Dim Start_Channel As Integer
+        Dim hComm As IntPtr
+        Dim Result As Boolean
+
+        Slot = CInt(Me.cmbSlot.Text)
+        Start_Channel = CInt(Me.txtChannel.Text)
+
+        hComm = PACNET.UART.Open("")
+        Result = WriteDO_MF(hComm, Slot, Start_Channel, 0)
+        UART.Close(hComm)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+
+        'write DO module 2
+        Slot = CInt(Me.cmbSlot2.Text)
+        Start_Channel = CInt(Me.txtChannel2.Text)
+
+        Result = WriteDO(0, Slot, Start_Channel, 0)
+
+        If Result = False Then
+            Dim ErrCode As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
+                            "Error Code: 0x" & ErrCode.ToString("X"))
+
+        End If
+    End Sub
+End Class
