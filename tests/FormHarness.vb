@@ -1,0 +1,66 @@
+' What every form test needs: a fresh rack, a part's Form1 shown on the display, its controls
+' found by name, clicks, and the text of the MessageBox a click shows.
+Imports System.IO
+Imports System.Reflection
+Imports NUnit.Framework
+
+Public MustInherit Class FormHarness(Of TForm As {Form, New})
+
+    Protected Form As TForm
+
+    <SetUp>
+    Public Sub ShowForm()
+        Dim rack As String = Path.Combine(Path.GetTempPath(), "pac_rack_" & Guid.NewGuid().ToString("N") & ".txt")
+        Environment.SetEnvironmentVariable("PAC_RACK", rack)
+        Form = New TForm()
+        Form.Show()
+        Application.DoEvents()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseForm()
+        Form.Dispose()
+        File.Delete(Rack.FilePath())
+    End Sub
+
+    Protected Function Find(Of T As Control)(ByVal name As String) As T
+        Dim found() As Control = Form.Controls.Find(name, True)
+        Assert.That(found, Has.Length.EqualTo(1), "control " & name)
+        Return CType(found(0), T)
+    End Function
+
+    Protected Function Text(ByVal name As String) As String
+        Return Find(Of Control)(name).Text
+    End Function
+
+    Protected Sub SetText(ByVal name As String, ByVal value As String)
+        Find(Of Control)(name).Text = value
+    End Sub
+
+    Protected Sub Click(ByVal name As String)
+        Find(Of Button)(name).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' Clicks and returns the text of the MessageBox the click showed, closing it; Nothing when
+    ' none was shown.
+    Protected Function ClickForMessage(ByVal name As String) As String
+        Dim message As String = Nothing
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    Dim field As FieldInfo = open.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    If field IsNot Nothing Then
+                        message = CStr(field.GetValue(open))
+                        open.Close()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Click(name)
+        timer.Dispose()
+        Return message
+    End Function
+End Class
