@@ -17,5 +17,13 @@ Namespace PACNET
         Public Shared Function ReadDI_MF(ByVal handle As IntPtr, ByVal slot As Integer, ByVal total As Integer, ByRef value As UInteger) As Boolean
             Return ReadDI(handle, slot, total, value)
         End Function
+
+        Public Shared Function WriteDO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal total As Integer, ByVal value As UInteger) As Boolean
+            Return Modules.WriteDO(handle, slot, total, value)
+        End Function
+
+        Public Shared Function WriteDO_MF(ByVal handle As IntPtr, ByVal slot As Integer, ByVal total As Integer, ByVal value As UInteger) As Boolean
+            Return Modules.WriteDO(handle, slot, total, value)
+        End Function
     End Class
 End Namespace
