@@ -45,6 +45,11 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
     ' Clicks and returns the text of the MessageBox the click showed, closing it; Nothing when
     ' none was shown.
     Protected Function ClickForMessage(ByVal name As String) As String
+        Return ForMessage(Sub() Click(name))
+    End Function
+
+    ' The same for any action, e.g. picking an item that shows a MessageBox.
+    Protected Function ForMessage(ByVal action As Action) As String
         Dim message As String = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -59,7 +64,7 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
                 Next
             End Sub
         timer.Start()
-        Click(name)
+        action()
         timer.Dispose()
         Return message
     End Function
