@@ -95,7 +95,7 @@ Public Class Form1
         pac8026W.WriteAO(slotIndex, channel, gain, Convert.ToSingle(txtArray(channel).Text))
     End Sub
 
-    Private Sub btnWriteDO_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub btnWriteDO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWriteDO.Click
         pac8026W.WriteDO(slotIndex, Convert.ToInt16(txtDOOut.Text))
     End Sub
 
@@ -122,7 +122,7 @@ Public Class Form1
         pac8026W.WriteAO(slotIndex, 0, gain, Convert.ToSingle(txtAO0.Text))
     End Sub
 
-    Private Sub button1_Click_1(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
 
         Dim gain As Int16 = cboAOGain.SelectedIndex
         pac8026W.WriteAO(slotIndex, 1, gain, Convert.ToSingle(txtAO1.Text))
