@@ -34,6 +34,10 @@ Friend Module Modules
         Return openHandles.Remove(handle) OrElse Fail(PACNET.ErrCode.InvalidHandle)
     End Function
 
+    Friend Function IsOpen(ByVal handle As IntPtr) As Boolean
+        Return openHandles.Contains(handle) OrElse Fail(PACNET.ErrCode.InvalidHandle)
+    End Function
+
     ' IntPtr.Zero serves the slots 0-7 of the controller; an open handle serves them and the
     ' remote modules. A channel count is the number of bits read or written, 1-32.
     Friend Function Check(ByVal handle As IntPtr, ByVal slot As Integer, ByVal total As Integer) As Boolean
@@ -59,6 +63,24 @@ Friend Module Modules
         If (value And Not Mask(total)) <> 0 Then Return Fail(PACNET.ErrCode.OutOfRange)
         Rack.Write(slot, "DO", value)
         Rack.Write(slot, "DI", value)
+        Return True
+    End Function
+
+    ' AO channel n of a module is AO<n>, within +-AORange (volts).
+    Friend Const AORange As Single = 10
+
+    Friend Function WriteAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByVal value As Single) As Boolean
+        If Not Check(handle, slot, total) Then Return False
+        If channel < 0 OrElse channel >= total Then Return Fail(PACNET.ErrCode.InvalidChannel)
+        If Math.Abs(value) > AORange Then Return Fail(PACNET.ErrCode.OutOfRange)
+        Rack.Write(slot, "AO" & channel, value)
+        Return True
+    End Function
+
+    Friend Function ReadAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByRef value As Single) As Boolean
+        If Not Check(handle, slot, total) Then Return False
+        If channel < 0 OrElse channel >= total Then Return Fail(PACNET.ErrCode.InvalidChannel)
+        value = CSng(Rack.Read(slot, "AO" & channel))
         Return True
     End Function
 End Module
