@@ -41,6 +41,7 @@ Friend Module Modules
         If Not isLocal AndAlso (slot < RemoteBase OrElse slot > RemoteBase + 255) Then Return Fail(PACNET.ErrCode.InvalidSlot)
         If Not openHandles.Contains(handle) AndAlso Not (handle = IntPtr.Zero AndAlso isLocal) Then Return Fail(PACNET.ErrCode.InvalidHandle)
         If total < 1 OrElse total > 32 Then Return Fail(PACNET.ErrCode.InvalidChannel)
+        Watchdog.Trip(slot)
         LastError = PACNET.ErrCode.NoError
         Return True
     End Function
