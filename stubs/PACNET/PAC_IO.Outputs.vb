@@ -99,7 +99,8 @@ Namespace PACNET
             Return GetDO(handle, slot, total, "SAFE_DO", value)
         End Function
 
-        ' Enabling starts the count from now; ifail is taken as the callers pass it.
+        ' Configuring starts the count from now. The callers pass 0 for ifail, whose role they leave
+        ' open; it is not used.
         Public Shared Function SetModuleWDTConfig(ByVal handle As IntPtr, ByVal slot As Integer, ByVal enable As Short, ByVal timeout As Integer, ByVal ifail As Integer) As Boolean
             If Not Modules.Check(handle, slot, 1) Then Return False
             If timeout < 1 OrElse timeout > 255 Then Return Modules.Fail(ErrCode.OutOfRange)
