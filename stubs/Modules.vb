@@ -45,6 +45,7 @@ Friend Module Modules
         If Not isLocal AndAlso (slot < RemoteBase OrElse slot > RemoteBase + 255) Then Return Fail(PACNET.ErrCode.InvalidSlot)
         If Not openHandles.Contains(handle) AndAlso Not (handle = IntPtr.Zero AndAlso isLocal) Then Return Fail(PACNET.ErrCode.InvalidHandle)
         If total < 1 OrElse total > 32 Then Return Fail(PACNET.ErrCode.InvalidChannel)
+        Watchdog.Trip(slot)
         LastError = PACNET.ErrCode.NoError
         Return True
     End Function
@@ -66,21 +67,22 @@ Friend Module Modules
         Return True
     End Function
 
-    ' AO channel n of a module is AO<n>, within +-AORange (volts).
+    ' AO channel n of a module is AO<n> (its power-on and safe values POWERON_AO<n> and
+    ' SAFE_AO<n>), within +-AORange (volts).
     Friend Const AORange As Single = 10
 
-    Friend Function WriteAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByVal value As Single) As Boolean
+    Friend Function WriteAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByVal value As Single, Optional ByVal name As String = "AO") As Boolean
         If Not Check(handle, slot, total) Then Return False
         If channel < 0 OrElse channel >= total Then Return Fail(PACNET.ErrCode.InvalidChannel)
-        If Math.Abs(value) > AORange Then Return Fail(PACNET.ErrCode.OutOfRange)
-        Rack.Write(slot, "AO" & channel, value)
+        If Not (Math.Abs(value) <= AORange) Then Return Fail(PACNET.ErrCode.OutOfRange)
+        Rack.Write(slot, name & channel, CDbl(CDec(value)))
         Return True
     End Function
 
-    Friend Function ReadAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByRef value As Single) As Boolean
+    Friend Function ReadAO(ByVal handle As IntPtr, ByVal slot As Integer, ByVal channel As Integer, ByVal total As Integer, ByRef value As Single, Optional ByVal name As String = "AO") As Boolean
         If Not Check(handle, slot, total) Then Return False
         If channel < 0 OrElse channel >= total Then Return Fail(PACNET.ErrCode.InvalidChannel)
-        value = CSng(Rack.Read(slot, "AO" & channel))
+        value = CSng(Rack.Read(slot, name & channel))
         Return True
     End Function
 End Module
