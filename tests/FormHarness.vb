@@ -45,6 +45,11 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
     ' Clicks and returns the text of the MessageBox the click showed, closing it; Nothing when
     ' none was shown.
     Protected Function ClickForMessage(ByVal name As String) As String
+        Return ForMessage(Sub() Click(name))
+    End Function
+
+    ' The same for any action of a user, such as a pick in a list.
+    Protected Function ForMessage(ByVal action As Action) As String
         Dim message As String = Nothing
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -59,8 +64,25 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
                 Next
             End Sub
         timer.Start()
-        Click(name)
+        action()
         timer.Dispose()
         Return message
+    End Function
+
+    ' Clicks a check box as a user does: it toggles and raises Click.
+    Protected Sub ClickBox(ByVal name As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of CheckBox)(name), {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ' Lets the form's timers run until the condition holds (True) or 3 s have passed (False).
+    Protected Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If watch.ElapsedMilliseconds > 3000 Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
     End Function
 End Class

@@ -552,6 +552,7 @@ Partial Class Form1
         '
         'timer1
         '
+        Me.timer1.Enabled = True
         '
         'button4
         '
