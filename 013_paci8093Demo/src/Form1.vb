@@ -57,7 +57,7 @@ Partial Public Class Form1
 
             GetChannelXOR()
         Else
-            Me.Text = "Can not find 8093W at slot " + ret.ToString()
+            Me.Text = "Can not find 8093W at slot " + slotIndex.ToString()
         End If
     End Sub
 
