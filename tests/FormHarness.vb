@@ -68,4 +68,21 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
         timer.Dispose()
         Return message
     End Function
+
+    ' Clicks a check box as a user does: it toggles and raises Click.
+    Protected Sub ClickBox(ByVal name As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of CheckBox)(name), {EventArgs.Empty})
+        Application.DoEvents()
+    End Sub
+
+    ' Lets the form's timers run until the condition holds (True) or 3 s have passed (False).
+    Protected Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim watch As Stopwatch = Stopwatch.StartNew()
+        Do Until condition()
+            If watch.ElapsedMilliseconds > 3000 Then Return False
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return True
+    End Function
 End Class
