@@ -19,9 +19,7 @@ Namespace pac8014WNet
         Private Shared ReadOnly FullScale() As Single = {10, 5, 2.5, 1.25, 20}
 
         Public Shared Function Init(ByVal slot As Short) As Integer
-            If slot < 0 OrElse slot > 7 Then Return NoCard
-            Dim card As Double = Rack.Read(slot, "CARD")
-            Return If(card = 0 OrElse card = 8014, 0, NoCard)
+            Return If(CardSlot.Holds(slot, 8014), 0, NoCard)
         End Function
 
         Public Shared Function LibVersion() As Short

@@ -22,9 +22,8 @@ Namespace pac8026WNet
             Return "2026/12/15"
         End Function
 
-        ' A slot 0-7 holds this card unless the rack's <slot>.CARD names another.
         Public Shared Function Init(ByVal slot As Integer) As Integer
-            If slot < 0 OrElse slot > 7 OrElse Not {0, Card}.Contains(CInt(Rack.Read(slot, "CARD"))) Then Return PACNET.ErrCode.InvalidSlot
+            If Not CardSlot.Holds(slot, Card) Then Return PACNET.ErrCode.InvalidSlot
             Return 0
         End Function
 

@@ -18,9 +18,7 @@ Namespace pac8172WNet
             {&H30, {0, 20}}, {&H31, {4, 20}}, {&H32, {0, 10}}, {&H33, {-10, 10}}, {&H34, {0, 5}}, {&H35, {-5, 5}}}
 
         Public Shared Function Init(ByVal slot As Integer) As Integer
-            If slot < 0 OrElse slot > 7 Then Return NoCard
-            Dim card As Double = Rack.Read(slot, "CARD")
-            Return If(card = 0 OrElse card = 8172, 0, NoCard)
+            Return If(CardSlot.Holds(slot, 8172), 0, NoCard)
         End Function
 
         ' 0 when the module's channel can be reached, else the error code.
