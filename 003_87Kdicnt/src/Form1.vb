@@ -49,7 +49,7 @@ Public Class Form1
             nRetCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(nRetCode, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + nRetCode.ToString("X"))
         Else
-            txtValue.Text = ""
+            textBox1.Text = ""
         End If
     End Sub
 
@@ -110,7 +110,7 @@ Public Class Form1
             nRetCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(nRetCode, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + nRetCode.ToString("X"))
         Else
-            txtValue.Text = ""
+            textBox1.Text = ""
         End If
     End Sub
 

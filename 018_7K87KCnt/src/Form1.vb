@@ -136,8 +136,6 @@ Partial Public Class Form1
 		Else
 			txtDiValue.Text = Convert.ToString(uCount)
 		End If
-        
-        UART.Close(hPort)
 	End Sub
 
 	
