@@ -69,10 +69,15 @@ Public MustInherit Class FormHarness(Of TForm As {Form, New})
         Return message
     End Function
 
+    ' Calls a control's protected On<Event> as the user's click, key or activation would.
+    Protected Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+        Application.DoEvents()
+    End Sub
+
     ' Clicks a check box as a user does: it toggles and raises Click.
     Protected Sub ClickBox(ByVal name As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(Of CheckBox)(name), {EventArgs.Empty})
-        Application.DoEvents()
+        Raise(Find(Of CheckBox)(name), "OnClick", EventArgs.Empty)
     End Sub
 
     ' Lets the form's timers run until the condition holds (True) or 3 s have passed (False).

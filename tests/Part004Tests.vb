@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 
 <TestFixture>
@@ -8,11 +7,6 @@ Public Class Part004Tests
     Private Function Boxes() As CheckBox()
         Return Find(Of Panel)("panel1").Controls.OfType(Of CheckBox)().ToArray()
     End Function
-
-    ' Calls a control's protected On<Event> as the user's click or key would.
-    Private Sub Raise(ByVal target As Control, ByVal name As String, ByVal e As EventArgs)
-        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
-    End Sub
 
     Private Sub WriteDO(ByVal value As String)
         SetText("textBox3", value)

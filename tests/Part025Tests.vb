@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports NUnit.Framework
 
 <TestFixture>
@@ -29,7 +28,7 @@ Public Class Part025Tests
     <Test>
     Public Sub CheckBoxesSendTheStartMaskOnceTheFormIsActive()
         ' What a click into the window does on a desktop (Xvfb has no window manager to do it).
-        Form.GetType().GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {EventArgs.Empty})
+        Raise(Form, "OnActivated", EventArgs.Empty)
         ' A click on a box sets its CheckState.
         Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
         Find(Of CheckBox)("ckEnPWM2").CheckState = CheckState.Checked
