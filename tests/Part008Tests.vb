@@ -26,6 +26,16 @@ Public Class Part008Tests
     End Sub
 
     <Test>
+    Public Sub TheDIStatusLabelsFollowTheCardsDI()
+        Rack.Write(2, "DI", 5)
+        Pick("cboSlotIndex", 2)
+        Assert.That(WaitFor(Function() Text("lbDI0") = "ON" AndAlso Text("lbDI2") = "ON"))
+        Assert.That(Text("lbDI1"), [Is].EqualTo("OFF"))
+        Rack.Write(2, "DI", 2)
+        Assert.That(WaitFor(Function() Text("lbDI0") = "OFF" AndAlso Text("lbDI1") = "ON" AndAlso Text("lbDI2") = "OFF"))
+    End Sub
+
+    <Test>
     Public Sub SetHzDutyShowsWhatTheCardClockGives()
         Pick("cboSlotIndex", 0)
         SetText("txtHz2", "3000000")

@@ -75,6 +75,11 @@ Public Class Form1
             Else
                 pwm(i).Text = "OFF"
             End If
+            If diArray(i) = 1 Then
+                dioff(i).Text = "ON"
+            Else
+                dioff(i).Text = "OFF"
+            End If
         Next
     End Sub
 
