@@ -66,4 +66,24 @@ Public Class Part001Tests
         SetText("txtDICNTChannel", "16")
         Assert.That(ClickForMessage("btnReadCnt"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+    <Test>
+    Public Sub AFailedOpenShowsTheErrorAndLeavesThePortClosed()
+        SetText("txtBuadRate", "fast")
+        Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
+        Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
+        Assert.That(Find(Of Button)("btnClose").Enabled, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsRead()
+        Rack.Write(Remote, "DI", 5)
+        OpenPort()
+        SetText("txtAddress", "")
+        Assert.That(ClickForMessage("btnRead"), Does.Contain(""""""))
+        Assert.That(Text("txtRead"), [Is].Empty)
+        SetText("txtAddress", "1")
+        SetText("txtDICNTChannel", "x")
+        Assert.That(ClickForMessage("btnReadCnt"), Does.Contain("""x"""))
+        Assert.That(Text("txtRead"), [Is].Empty)
+    End Sub
 End Class

@@ -60,4 +60,12 @@ Public Class Part004Tests
         Assert.That(shown.OfType(Of Label)().Count(), [Is].EqualTo(8))
         Assert.That(shown.OfType(Of CheckBox)().Count(), [Is].EqualTo(8))
     End Sub
+    <Test>
+    Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
+        WriteDO("3")
+        SetText("textBox3", "")
+        Assert.That(ClickForMessage("button2"), [Is].Not.Null)
+        Assert.That(Rack.Read(1, "DO"), [Is].EqualTo(3))
+        Assert.That(ForMessage(Sub() Raise(Find(Of TextBox)("textBox3"), "OnKeyDown", New KeyEventArgs(Keys.Return))), [Is].Not.Null)
+    End Sub
 End Class

@@ -31,4 +31,13 @@ Public Class Part005Tests
         Assert.That(ClickForMessage("btnRead"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
         Assert.That(Text("txtValue2"), [Is].EqualTo("BEEF"))
     End Sub
+    <Test>
+    Public Sub AnEmptySlotIsReportedAndThatModuleIsNotRead()
+        Rack.Write(1, "DI", &H1234)
+        Find(Of ComboBox)("cmbSlot2").Text = ""
+        Assert.That(ClickForMessage("btnRead"), Does.Contain(""""""))
+        Assert.That(Text("txtValue"), [Is].EqualTo("1234"))
+        Find(Of ComboBox)("cmbSlot").Text = ""
+        Assert.That(ClickForMessage("btnRead_MF"), Does.Contain(""""""))
+    End Sub
 End Class

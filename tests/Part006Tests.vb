@@ -39,6 +39,7 @@ Public Class Part006Tests
         Click("btnOpen")
         ' What a click into the window does on a desktop (Xvfb has no window manager to do it).
         Raise(Form, "OnActivated", EventArgs.Empty)
+        Click("btnRead")
         ' A click on a box sets its CheckState.
         Find(Of CheckBox)("ckEnPWM0").CheckState = CheckState.Checked
         Find(Of CheckBox)("ckEnPWM3").CheckState = CheckState.Checked
@@ -66,5 +67,14 @@ Public Class Part006Tests
         Click("btnSavePWM")
         Assert.That(Rack.Read(Slot, "SAVED_PWM_FREQ4"), [Is].EqualTo(1000))
         Assert.That(Rack.Read(Slot, "SAVED_PWM_DUTY4"), [Is].EqualTo(50))
+    End Sub
+    <Test>
+    Public Sub ACheckBoxAfterReadKeepsTheChannelsReadAsRunning()
+        Rack.Write(Slot, "PWM_START", 5)
+        Click("btnOpen")
+        Raise(Form, "OnActivated", EventArgs.Empty)
+        Click("btnRead")
+        Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
+        Assert.That(Rack.Read(Slot, "PWM_START"), [Is].EqualTo(7))
     End Sub
 End Class

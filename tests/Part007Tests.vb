@@ -33,4 +33,11 @@ Public Class Part007Tests
         Click("btnAO0")
         Assert.That(Rack.Read(1, "P0.G8.AO0"), [Is].EqualTo(5))
     End Sub
+    <Test>
+    Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
+        Pick("cboSlot", 2)
+        SetText("txtAO1", "")
+        Assert.That(ClickForMessage("btnAO1"), [Is].Not.Null)
+        Assert.That(Rack.Read(2, "P0.G8.AO1"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -41,6 +41,8 @@ Public Class Part008Tests
         SetText("txtHz2", "3000000")
         Click("button3")
         Assert.That({Text("txtHz2"), Text("txtDuty2")}, [Is].EqualTo({"3076923.1", "46.2"}))
+        Click("button3")
+        Assert.That({Text("txtHz2"), Text("txtDuty2")}, [Is].EqualTo({"3076923.1", "46.2"}), "set again from the read-back")
     End Sub
 
     <Test>

@@ -62,4 +62,11 @@ Public Class Part011Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+    <Test, Timeout(5000)>
+    Public Sub ReadAIOnASlotWithoutTheCardLeavesTheBoxes()
+        Pick("cboSlot", 3)
+        Rack.Write(3, "CARD", 8014)
+        Click("btnAI")
+        Assert.That(Text("txtAI0"), [Is].Empty)
+    End Sub
 End Class

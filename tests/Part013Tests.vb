@@ -96,4 +96,12 @@ Public Class Part013Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+    <Test>
+    Public Sub AnEmptyPresetIsReportedAndNotSent()
+        Rack.Write(0, "ENC0", 7)
+        Pick("cboSlotIndex", 0)
+        SetText("txtPreset0", "")
+        Assert.That(ClickForMessage("cmdPreset0"), [Is].Not.Null)
+        Assert.That(Rack.Read(0, "ENC0"), [Is].EqualTo(7))
+    End Sub
 End Class

@@ -21,4 +21,10 @@ Public Class Part014Tests
         SetText("txtChannel", "33")
         Assert.That(ClickForMessage("btnReadDI"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+    <Test>
+    Public Sub ReadingBeforePickingASlotIsReported()
+        Assert.That(ClickForMessage("btnReadDI"), Does.Contain(""""""))
+        Assert.That(ClickForMessage("btnReadDI_MF"), Does.Contain(""""""))
+        Assert.That(Text("txtValue"), [Is].Empty)
+    End Sub
 End Class

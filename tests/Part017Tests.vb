@@ -53,4 +53,15 @@ Public Class Part017Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+    <Test>
+    Public Sub AOWithNoNumberOrNoChannelWritesNothing()
+        Pick(2, 2, 1)
+        SetText("txtAO", "")
+        Click("btnAO")
+        Assert.That(Text("sBar"), [Is].EqualTo("Output Data is not a number"))
+        SetText("txtAO", "99999999999")
+        Click("btnAO")
+        Assert.That(Text("sBar"), [Is].EqualTo("Output Data out of range"))
+        Assert.That(Rack.Read(2, "AO1"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -56,4 +56,11 @@ Public Class Part018Tests
         SetText("txtChannel", "32")
         Assert.That(ClickForMessage("btnClearCnt"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+    <Test>
+    Public Sub AFailedOpenShowsTheErrorAndLeavesThePortClosed()
+        SetText("cmbPort", "COM3")
+        SetText("txtBuadRate", "fast")
+        Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
+        Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
+    End Sub
 End Class

@@ -42,4 +42,14 @@ Public Class Part024Tests
         Assert.That(ClickForMessage("btnWrite"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
         Assert.That(Rack.Read(6, "DO"), [Is].EqualTo(&H1234))
     End Sub
+    <Test>
+    Public Sub AnEmptySlotIsReportedAndNothingIsWritten()
+        Find(Of ComboBox)("cmbSlot").Text = ""
+        Assert.That(ClickForMessage("btnWrite"), Does.Contain(""""""))
+        Assert.That(Rack.Read(6, "DO"), [Is].EqualTo(0))
+        Find(Of ComboBox)("cmbSlot").Text = "0"
+        SetText("txtValue2", "xyz")
+        Assert.That(ClickForMessage("btnWrite_MF"), [Is].Not.Null)
+        Assert.That({Rack.Read(0, "DO"), Rack.Read(6, "DO")}, [Is].EqualTo({&HBEEF, 0}))
+    End Sub
 End Class

@@ -29,6 +29,7 @@ Public Class Part025Tests
     Public Sub CheckBoxesSendTheStartMaskOnceTheFormIsActive()
         ' What a click into the window does on a desktop (Xvfb has no window manager to do it).
         Raise(Form, "OnActivated", EventArgs.Empty)
+        Click("btnRead")
         ' A click on a box sets its CheckState.
         Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
         Find(Of CheckBox)("ckEnPWM2").CheckState = CheckState.Checked
@@ -54,5 +55,20 @@ Public Class Part025Tests
         Click("btnSavePWM")
         Assert.That(Rack.Read(7, "SAVED_PWM_FREQ4"), [Is].EqualTo(1000))
         Assert.That(Rack.Read(7, "SAVED_PWM_DUTY4"), [Is].EqualTo(50))
+    End Sub
+    <Test>
+    Public Sub ACheckBoxAfterReadKeepsTheChannelsReadAsRunning()
+        Rack.Write(7, "PWM_START", 5)
+        Raise(Form, "OnActivated", EventArgs.Empty)
+        Click("btnRead")
+        Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
+        Assert.That(Rack.Read(7, "PWM_START"), [Is].EqualTo(7))
+    End Sub
+
+    <Test>
+    Public Sub AnEmptyFrequencyIsReportedAndNothingIsSent()
+        SetText("txtHz3", "")
+        Assert.That(ClickForMessage("btnPWM3"), [Is].Not.Null)
+        Assert.That(Rack.Read(7, "PWM_DUTY3"), [Is].EqualTo(0))
     End Sub
 End Class

@@ -46,9 +46,8 @@ Public Class Part026Tests
     <Test>
     Public Sub ABadPortOrValueShowsTheError()
         Find(Of ComboBox)("cmbCOMPort").Text = ""
-        Click("btnOpen")
-        Assert.That(ClickForMessage("btnRead"), [Is].EqualTo("InvalidHandle" & vbLf & "Error Code: 0x1"))
-        Click("btnClose")
+        Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
+        Assert.That(Find(Of Panel)("panel1").Enabled, [Is].False)
         Open("8")
         SetText("txtValue", "1ff")
         Assert.That(ClickForMessage("btnWrite"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))

@@ -18,4 +18,9 @@ Public Class Part027Tests
         SetText("txtChannel", "33")
         Assert.That(ClickForMessage("btnRead"), [Is].EqualTo("Read data error"))
     End Sub
+    <Test>
+    Public Sub ReadingBeforePickingASlotIsReported()
+        Assert.That(ClickForMessage("btnRead"), Does.Contain(""""""))
+        Assert.That(Text("txtValue"), [Is].Empty)
+    End Sub
 End Class

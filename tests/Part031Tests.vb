@@ -35,4 +35,10 @@ Public Class Part031Tests
         Assert.That(Rack.Read(1001, "AO1"), [Is].EqualTo(3.5))
         Assert.That(WriteAO("11"), [Is].EqualTo("Write data error"), "out of range")
     End Sub
+    <Test>
+    Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
+        Open("115200")
+        Assert.That(WriteAO(""), [Is].Not.Null.And.Not.EqualTo("Write data error"))
+        Assert.That(Rack.Read(1001, "AO1"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -88,4 +88,12 @@ Public Class Part032Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+    <Test>
+    Public Sub ACountPastTheBufferIsRefusedAndStartAsksForTheConfiguration()
+        Pick("cboSlot", 3)
+        SetText("txtTargetCnt", "9000")
+        Assert.That(ClickForMessage("btnSet"), [Is].EqualTo("The total sample count can be at most 8192"))
+        ShowScanTab()
+        Assert.That(ClickForMessage("btnStart"), [Is].EqualTo("Please Configure the Magic Scan Parameters first"))
+    End Sub
 End Class

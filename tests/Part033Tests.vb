@@ -75,4 +75,21 @@ Public Class Part033Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+    <Test>
+    Public Sub StartBeforePickingASlotReadsNoSlot()
+        Rack.Write(0, "DO", 2)
+        Click("btnStart")
+        Assert.That(Polled("lbDOVal"), [Is].Not.EqualTo("2"))
+    End Sub
+
+    <Test>
+    Public Sub AnEmptyAOValueIsReportedAndNothingIsWritten()
+        Find(Of ComboBox)("cboSlotIndex").SelectedIndex = 1
+        Find(Of TabControl)("tabControl1").SelectedIndex = 3
+        Find(Of ComboBox)("cboAOGain").SelectedIndex = 0
+        SetText("txtAO0", "")
+        Assert.That(ClickForMessage("btnAO0"), [Is].Not.Null)
+        Assert.That(ClickForMessage("button1"), [Is].Not.Null)
+        Assert.That(Rack.Read(1, "AO0"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -5,7 +5,8 @@ Imports PACNET
 Public Class Form1
 
     ''' <summary>
-    ''' This holds the handle from UART.Open and is IntPtr.Zero until Open is clicked.
+    ''' This holds the handle from UART.Open and is IntPtr.Zero until Open is clicked and after
+    ''' Close.
     ''' </summary>
     Private hPort As IntPtr
 
@@ -50,6 +51,11 @@ Public Class Form1
         strCon = portText & "," & _
         txtBuadRate.Text
         hPort = UART.Open(strCon)
+        If hPort = New IntPtr(-1) Then
+            Dim err As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show(CType(err, ErrCode).ToString() & Chr(10) & "Error Code: 0x" & err.ToString("X"))
+            Exit Sub
+        End If
         ' Only one of Open and Close is enabled at a time.
         btnOpen.Enabled = False
         btnClose.Enabled = True
@@ -57,6 +63,7 @@ Public Class Form1
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Call UART.Close(hPort)
+        hPort = IntPtr.Zero
         btnOpen.Enabled = True
         btnClose.Enabled = False
     End Sub
@@ -68,9 +75,14 @@ Public Class Form1
         Dim address As Integer
         Dim channel As Integer
 
-        ' CInt accepts "01" as 1 but throws on empty or non-numeric text.
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
+        ' CInt accepts "01" as 1; empty or non-numeric text is reported and nothing is read.
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         ' On False, the library's last error is shown both as its ErrCode name and in hex. For
         ' example, 255 appears as "0xFF".
@@ -91,8 +103,13 @@ Public Class Form1
         Dim address As Integer
         Dim channel As Integer
 
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         If PAC_IO.ReadDI_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), channel, data) = False Then
             Dim err As UInteger
@@ -110,9 +127,14 @@ Public Class Form1
         Dim channel As Integer
         Dim int_channel As Integer
 
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
-        int_channel = CInt(txtDICNTChannel.Text)
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+            int_channel = CInt(txtDICNTChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         ' The clear and counter calls take the counter channel before the read channel, unlike
         ' ReadDI, which takes only the read channel.
@@ -133,9 +155,14 @@ Public Class Form1
         Dim channel As Integer
         Dim int_channel As Integer
 
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
-        int_channel = CInt(txtDICNTChannel.Text)
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+            int_channel = CInt(txtDICNTChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         If PAC_IO.ReadDICNT(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel, data) = False Then
             Dim err As UInteger
@@ -153,9 +180,14 @@ Public Class Form1
         Dim channel As Integer
         Dim int_channel As Integer
 
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
-        int_channel = CInt(txtDICNTChannel.Text)
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+            int_channel = CInt(txtDICNTChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
         If PAC_IO.ClearDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel) = False Then
             Dim err As UInteger
@@ -172,9 +204,14 @@ Public Class Form1
         Dim channel As Integer
         Dim int_channel As Integer
 
-        address = CInt(txtAddress.Text)
-        channel = CInt(txtChannel.Text)
-        int_channel = CInt(txtDICNTChannel.Text)
+        Try
+            address = CInt(txtAddress.Text)
+            channel = CInt(txtChannel.Text)
+            int_channel = CInt(txtDICNTChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
 
 
         If PAC_IO.ReadDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel, data) = False Then

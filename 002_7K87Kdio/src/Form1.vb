@@ -40,8 +40,9 @@ Public Class Form1
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
 
-        ' hPort keeps its old value after closing.
+        ' hPort is cleared after closing, so Read and Write pass no closed handle.
         UART.Close(hPort)
+        hPort = IntPtr.Zero
         btnOpen.Enabled = True
         btnClose.Enabled = False
     End Sub

@@ -101,9 +101,14 @@ Public Class Form1
         Dim DOWriteValue As UInt32
         slot = (cbbSlot.SelectedIndex + 1)
         DOChannel = Integer.Parse(cbbDOCh.Items(cbbDOCh.SelectedIndex).ToString())
-        ' The value comes from textBox3 as typed or as built from the checkboxes. Non-numeric text
-        ' makes UInt32.Parse throw.
-        DOWriteValue = UInt32.Parse(textBox3.Text)
+        ' The value comes from textBox3 as typed or as built from the checkboxes. Empty or
+        ' non-numeric text is reported and nothing is written.
+        Try
+            DOWriteValue = UInt32.Parse(textBox3.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         handle = uart_Open(strCommand)
         pac_WriteDO(handle, slot, DOChannel, DOWriteValue)
         uart_Close(handle)
@@ -263,6 +268,11 @@ Public Class Form1
             End If
             printShape(e, bCurrentColor, startX + xGap * (j Mod 8), startY + DOstartY + yGap * (j \ 8), LENGTH_CUBE_HL_DIVIDED_3, Hshape)
         Next
+        pRectangle.Dispose()
+        bBlack.Dispose()
+        bBlue.Dispose()
+        bGreen.Dispose()
+        bRed.Dispose()
     End Sub
 
     ''' <summary>
@@ -281,7 +291,12 @@ Public Class Form1
     Private Sub textBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles textBox3.KeyDown
         Dim data As UInt32
         If e.KeyData = Keys.Return Then
-            data = UInt32.Parse(textBox3.Text)
+            Try
+                data = UInt32.Parse(textBox3.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Return
+            End Try
             For i As Integer = 0 To 7
                 ' Setting Checked fires checkBox_CheckStateChanged, which rebuilds textBox3 from
                 ' the visible boxes only. With 4 DO channels, typing 255 becomes 15.

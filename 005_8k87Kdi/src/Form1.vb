@@ -10,10 +10,15 @@ Public Class Form1
         Dim slot As Integer
         Dim channel As Integer
 
-        ' CInt throws on empty or non-numeric text, and the slot list starts with nothing
-        ' selected, so reading before picking a slot raises an exception.
-        slot = CInt(Me.cmbSlot.Text)
-        channel = CInt(Me.txtChannel.Text)
+        ' The slot list starts with nothing selected. Empty or non-numeric text is reported and
+        ' ends the click before its module is read.
+        Try
+            slot = CInt(Me.cmbSlot.Text)
+            channel = CInt(Me.txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         Dim uartHandle As IntPtr
         uartHandle = UART.Open("")
@@ -34,8 +39,13 @@ Public Class Form1
             Me.txtValue.Text = value.ToString("X")
         End If
 
-        slot = CInt(Me.cmbSlot2.Text)
-        channel = CInt(Me.txtChannel2.Text)
+        Try
+            slot = CInt(Me.cmbSlot2.Text)
+            channel = CInt(Me.txtChannel2.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         ' The 8k module is read with no serial handle, so no port is opened for it.
         ok = PAC_IO.ReadDI(Nothing, slot, channel, value)
@@ -59,8 +69,13 @@ Public Class Form1
         Dim slot As Integer
         Dim channel As Integer
 
-        slot = CInt(Me.cmbSlot.Text)
-        channel = CInt(Me.txtChannel.Text)
+        Try
+            slot = CInt(Me.cmbSlot.Text)
+            channel = CInt(Me.txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         Dim uartHandle As IntPtr
         uartHandle = UART.Open("")
@@ -79,8 +94,13 @@ Public Class Form1
             Me.txtValue.Text = value.ToString("X")
         End If
 
-        slot = CInt(Me.cmbSlot2.Text)
-        channel = CInt(Me.txtChannel2.Text)
+        Try
+            slot = CInt(Me.cmbSlot2.Text)
+            channel = CInt(Me.txtChannel2.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         ok = PAC_IO.ReadDI(Nothing, slot, channel, value)
 

@@ -7,8 +7,8 @@ Public Class Form1
 
     Dim hPort As IntPtr
     ''' <summary>
-    ''' Last requested on/off state per channel, 1 or 0. SetPWMStart always gets all eight together
-    ''' as one bit mask.
+    ''' Last requested or read on/off state per channel, 1 or 0. SetPWMStart always gets all eight
+    ''' together as one bit mask.
     ''' </summary>
     Shared pwmStartBit(7) As Byte
     Private Shared Byactivated As Boolean = False
@@ -267,6 +267,7 @@ Public Class Form1
                     ' start mask back to the module while the boxes follow the status just read.
                     Byactivated = False
                     chkEnable(i).Checked = True
+                    pwmStartBit(i) = &H1
                     Byactivated = True
 
                 Else
@@ -274,6 +275,7 @@ Public Class Form1
                     pwmIndi(i).BackColor = Color.Gray
                     Byactivated = False
                     chkEnable(i).Checked = False
+                    pwmStartBit(i) = &H0
                     Byactivated = True
 
                 End If

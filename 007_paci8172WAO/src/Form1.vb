@@ -36,8 +36,15 @@ Public Class Form1
         ' Item index maps to the range code in each item's text: index 3 sends 48 + 3 = 51 (0x33).
         ' Item order must match these codes.
         Dim type As Short = CShort(cboBox(CH).SelectedIndex() + 48)
-        ' Non-numeric or empty text throws before the write.
-        WriteAOFloat(slotIndex, port, group, bitMode, CH, type, Convert.ToSingle(txtBox(CH).Text), 0)
+        ' Non-numeric or empty text is reported and nothing is written.
+        Dim value As Single
+        Try
+            value = Convert.ToSingle(txtBox(CH).Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
+        WriteAOFloat(slotIndex, port, group, bitMode, CH, type, value, 0)
 
     End Sub
 

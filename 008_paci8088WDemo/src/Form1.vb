@@ -249,11 +249,10 @@ Public Class Form1
         Dim valueH As UInt16 = 0
 
         index = Short.Parse(DirectCast(sender, Button).Tag.ToString())
-        ' Convert.ToUInt32 accepts only whole numbers, so text such as "1000.5" throws
-        ' FormatException.
-        Hz = Convert.ToUInt32(HzBox(index).Text)
+        ' CUInt and CUShort round a read-back such as "1000.5" to a whole number.
+        Hz = CUInt(HzBox(index).Text)
         ' Duty is a UInt16, so values above 65535 or below 0 throw OverflowException.
-        Duty = Convert.ToUInt16(DutyBox(index).Text)
+        Duty = CUShort(DutyBox(index).Text)
         '   Set pulse out Hz and Duty 
         SetPWMDuty(slotIndex, index, Hz, Duty)
 

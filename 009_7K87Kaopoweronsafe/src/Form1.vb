@@ -42,10 +42,15 @@ Public Class Form1
     Private Sub btnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOpen.Click
         ' Gives, for example, "COM3,9600".
         hPort = UART.Open(cmbCOMPort.Text + "," + cmbBaudRate.Text)
+        If hPort = New IntPtr(-1) Then
+            Dim lastError As UInteger = ErrHandling.GetLastError()
+            MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))
+            Exit Sub
+        End If
         btnOpen.Enabled = False
         btnClose.Enabled = True
-        ' panel1 holds every module button. It stays disabled until Open, so none of them runs
-        ' before hPort is set.
+        ' panel1 holds every module button. It stays disabled until Open succeeds, so none of them
+        ' runs before hPort is set.
         panel1.Enabled = True
     End Sub
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click

@@ -130,18 +130,19 @@ Public Class Form1
             End If
         Next
 
-        ' Loops until every channel from 0 to chNum-1 has been read at least once. A channel read
-        ' more than once keeps only its latest value.
+        ' Loops until every channel from 0 to chNum-1 has been read at least once, or a read fails.
+        ' A channel read more than once keeps only its latest value.
         While (1)
             ' The channel number comes back in aiCh and is used straight as an index into the
             ' 16-element arrays.
             ret = pac8172WNet.pac8172W.ReadAIHex(slotIndex, port, group, bitMode, aiCh, value)
-            ' ret is set to 1 only when this read succeeded, so a failed read never finishes the
-            ' loop even if all channels were already seen.
+            ' A failed read ends the loop and leaves every box showing its previous value.
             If ret >= 0 Then
                 ret = 1
                 aiHex(aiCh) = value
                 counter(aiCh) += 1
+            Else
+                Exit While
             End If
 
             ' Any channel still without a sample resets ret, so the loop keeps reading.

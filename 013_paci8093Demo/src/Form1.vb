@@ -21,8 +21,15 @@ Partial Public Class Form1
         Dim txtPreset As TextBox() = New TextBox(2) {txtPreset0, txtPreset1, txtPreset2}
         ' The button's Tag ("0" to "2") is both the channel number and the index into txtPreset.
         nCH = Short.Parse(CType(sender, Button).Tag.ToString())
-        ' Empty or non-numeric text makes Convert.ToInt32 throw a FormatException.
-        SetPreset(slotIndex, nCH, Convert.ToInt32(txtPreset(nCH).Text))
+        ' Empty or non-numeric text is reported and no preset is sent.
+        Dim preset As Integer
+        Try
+            preset = Convert.ToInt32(txtPreset(nCH).Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
+        SetPreset(slotIndex, nCH, preset)
 
     End Sub
 
@@ -123,7 +130,7 @@ Partial Public Class Form1
 
     Private Sub btnReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReset.Click
         Dim nCH As Integer
-        For nCH = 0 To 7
+        For nCH = 0 To 2
             ResetEncoder(slotIndex, nCH)
         Next
     End Sub

@@ -15,10 +15,15 @@ Public Class Form1
         Dim bRtn As Boolean
         Dim value As UInteger = Nothing
 
-        ' CInt throws on an empty or non-numeric entry, and the slot box starts empty and accepts
-        ' typed text.
-        intSlot = CInt(cmbSlot.Text)
-        intChannel = CInt(txtChannel.Text)
+        ' The slot box starts empty and accepts typed text. An empty or non-numeric entry is
+        ' reported and nothing is read.
+        Try
+            intSlot = CInt(cmbSlot.Text)
+            intChannel = CInt(txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hCOM = PACNET.UART.Open("")
         bRtn = PACNET.PAC_IO.ReadDI(hCOM, intSlot, intChannel, value)
@@ -45,8 +50,13 @@ Public Class Form1
         Dim bRtn As Boolean
         Dim value As UInteger = Nothing
 
-        intSlot = CInt(cmbSlot.Text)
-        intChannel = CInt(txtChannel.Text)
+        Try
+            intSlot = CInt(cmbSlot.Text)
+            intChannel = CInt(txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hCOM = PACNET.UART.Open("")
         bRtn = PACNET.PAC_IO.ReadDI_MF(hCOM, intSlot, intChannel, value)

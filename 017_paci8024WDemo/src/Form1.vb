@@ -76,55 +76,62 @@ Public Class Form1
 
         Dim chidx As Integer = 0
 
-        ' slotIndex stays -1 until a slot is chosen, so the button does nothing before then.
-        If slotIndex <> -1 Then
+        ' slotIndex stays -1 until a slot is chosen, so the button does nothing before then, nor
+        ' while no channel is chosen.
+        If slotIndex <> -1 AndAlso cboChIndex.SelectedIndex <> -1 Then
             chidx = cboChIndex.SelectedIndex
 
-            ' With no output type selected, SelectedIndex is -1, no case matches and nothing is
-            ' sent.
-            Select Case cboRange.SelectedIndex
+            Try
+                ' With no output type selected, SelectedIndex is -1, no case matches and nothing is
+                ' sent.
+                Select Case cboRange.SelectedIndex
 
-                Case 0
-                    ' Empty or non-numeric text makes Convert.ToSingle throw FormatException.
-                    If (Convert.ToSingle(txtAO.Text) > 10 OrElse Convert.ToSingle(txtAO.Text) < -10) Then
-                        sBar.Text = "Output Data out of range"
-                        Return
-                    Else
-                        pac8024W.VoltageOut(CShort(slotIndex), CShort(chidx), Convert.ToSingle(txtAO.Text))
-                        sBar.Text = ""
-                    End If
+                    Case 0
+                        ' Empty or non-numeric text is shown as not a number in the status bar.
+                        If (Convert.ToSingle(txtAO.Text) > 10 OrElse Convert.ToSingle(txtAO.Text) < -10) Then
+                            sBar.Text = "Output Data out of range"
+                            Return
+                        Else
+                            pac8024W.VoltageOut(CShort(slotIndex), CShort(chidx), Convert.ToSingle(txtAO.Text))
+                            sBar.Text = ""
+                        End If
 
-                Case 1
-                    If (Convert.ToSingle(txtAO.Text) > 20 OrElse Convert.ToSingle(txtAO.Text) < 0) Then
-                        sBar.Text = "Output Data out of range"
-                        Return
-                    Else
-                        pac8024W.CurrentOut(CShort(slotIndex), CShort(chidx), Convert.ToSingle(txtAO.Text))
-                        sBar.Text = ""
-                    End If
+                    Case 1
+                        If (Convert.ToSingle(txtAO.Text) > 20 OrElse Convert.ToSingle(txtAO.Text) < 0) Then
+                            sBar.Text = "Output Data out of range"
+                            Return
+                        Else
+                            pac8024W.CurrentOut(CShort(slotIndex), CShort(chidx), Convert.ToSingle(txtAO.Text))
+                            sBar.Text = ""
+                        End If
 
-                Case 2
-                    ' Bounds equal the Int16 range, so Convert.ToInt16 below cannot overflow once
-                    ' this check passes.
-                    If (Convert.ToInt32(txtAO.Text) > 32767 OrElse Convert.ToInt32(txtAO.Text) < -32768) Then
-                        sBar.Text = "Output Data out of range"
-                        Return
-                    Else
-                        pac8024W.VoltageOut_Hex(CShort(slotIndex), CShort(chidx), Convert.ToInt16(txtAO.Text))
-                        sBar.Text = ""
-                    End If
+                    Case 2
+                        ' Bounds equal the Int16 range, so Convert.ToInt16 below cannot overflow once
+                        ' this check passes.
+                        If (Convert.ToInt32(txtAO.Text) > 32767 OrElse Convert.ToInt32(txtAO.Text) < -32768) Then
+                            sBar.Text = "Output Data out of range"
+                            Return
+                        Else
+                            pac8024W.VoltageOut_Hex(CShort(slotIndex), CShort(chidx), Convert.ToInt16(txtAO.Text))
+                            sBar.Text = ""
+                        End If
 
-                Case 3
-                    ' The upper limit of 32767 keeps the value within Int16 for Convert.ToInt16
-                    ' below, so 32768 is rejected here.
-                    If (Convert.ToInt32(txtAO.Text) > 32767 OrElse Convert.ToInt32(txtAO.Text) < 0) Then
-                        sBar.Text = "Output Data out of range"
-                        Return
-                    Else
-                        pac8024W.CurrentOut_Hex(CShort(slotIndex), CShort(chidx), Convert.ToInt16(txtAO.Text))
-                        sBar.Text = ""
-                    End If
-            End Select
+                    Case 3
+                        ' The upper limit of 32767 keeps the value within Int16 for Convert.ToInt16
+                        ' below, so 32768 is rejected here.
+                        If (Convert.ToInt32(txtAO.Text) > 32767 OrElse Convert.ToInt32(txtAO.Text) < 0) Then
+                            sBar.Text = "Output Data out of range"
+                            Return
+                        Else
+                            pac8024W.CurrentOut_Hex(CShort(slotIndex), CShort(chidx), Convert.ToInt16(txtAO.Text))
+                            sBar.Text = ""
+                        End If
+                End Select
+            Catch ex As FormatException
+                sBar.Text = "Output Data is not a number"
+            Catch ex As OverflowException
+                sBar.Text = "Output Data out of range"
+            End Try
         End If
     End Sub
 End Class

@@ -7,7 +7,8 @@ Imports System.IO.Ports
 Partial Public Class Form1
 	Inherits Form
 	''' <summary>
-	''' Handle from UART.Open, shared by every button until UART.Close releases it.
+	''' Handle from UART.Open, shared by every button until UART.Close releases it and it is
+	''' cleared.
 	''' </summary>
 	Dim hPort As IntPtr
 	
@@ -50,12 +51,18 @@ Partial Public Class Form1
 	Private Sub btnOpen_Click(sender As Object, e As EventArgs) Handles btnOpen.Click
 		' The library takes port and baud as one comma-joined string, e.g. "COM3,38400".
 		hPort = UART.Open(cmbPort.Text + "," + txtBuadRate.Text)
+		If hPort = New IntPtr(-1) Then
+			Dim uErr As UInteger = ErrHandling.GetLastError()
+			MessageBox.Show(CType(uErr, ErrCode).ToString() + ControlChars.Lf + "Error Code: 0x" + uErr.ToString("X"))
+			Exit Sub
+		End If
 		btnOpen.Enabled = False
 		btnClose.Enabled = True
 	End Sub
 	
 	Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
 		UART.Close(hPort)
+		hPort = IntPtr.Zero
 		btnOpen.Enabled = True
 		btnClose.Enabled = False
 	End Sub

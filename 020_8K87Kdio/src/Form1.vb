@@ -80,8 +80,13 @@ Public Class Form1
         Slot = CType(cmbSlot2.Text, Integer)
         Channel_DO = CType(txtDOChannel2.Text, Integer)
         Channel_Di = CType(txtDIChannel2.Text, Integer)
-        PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
-        txtDIValue2.Text = DiVal.ToString("X")
+        ret = PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
+        If Not ret Then
+            Dim ec As UInt32 = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
+        Else
+            txtDIValue2.Text = DiVal.ToString("X")
+        End If
     End Sub
     'sub create button write DO_MF
     Private Sub btnWrite_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite_MF.Click
@@ -148,7 +153,12 @@ Public Class Form1
         Slot = CType(cmbSlot2.Text, Integer)
         Channel_DO = CType(txtDOChannel2.Text, Integer)
         Channel_Di = CType(txtDIChannel2.Text, Integer)
-        PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
-        txtDIValue2.Text = DiVal.ToString("X")
+        ret = PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
+        If Not ret Then
+            Dim ec As UInt32 = ErrHandling.GetLastError()
+            MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
+        Else
+            txtDIValue2.Text = DiVal.ToString("X")
+        End If
     End Sub
 End Class

@@ -11,7 +11,8 @@ Imports PACNET.Ethernet
 Public Class Form1
     ''' <summary>
     ''' Writes module 1, then module 2. A failed write on module 1 only shows a message, so module 2
-    ''' is still written. An exception while parsing module 1's input leaves both unwritten.
+    ''' is still written. Input that cannot be parsed is reported and ends the click, so a bad
+    ''' entry for module 1 leaves both unwritten.
     ''' </summary>
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
 
@@ -22,15 +23,20 @@ Public Class Form1
         Dim Result As Boolean
         Dim Value As UInteger
 
-        ' CInt throws if the slot box is empty, and the box starts with no selection. The box also
+        ' The slot box starts with no selection, and an empty box is reported. The box also
         ' accepts typed text outside 0 to 7.
-        Slot = CInt(Me.cmbSlot.Text)
-        ' This is passed as the channel argument, though the field is labelled as the total
-        ' channel count (default 16).
-        Start_Channel = CInt(Me.txtChannel.Text)
-        ' Parses hex text; for example, "1F" gives 31. Empty or non-hex text throws
-        ' FormatException, and more than eight hex digits throws OverflowException.
-        Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+        Try
+            Slot = CInt(Me.cmbSlot.Text)
+            ' This is passed as the channel argument, though the field is labelled as the total
+            ' channel count (default 16).
+            Start_Channel = CInt(Me.txtChannel.Text)
+            ' Parses hex text; for example, "1F" gives 31. Empty or non-hex text, or more than
+            ' eight hex digits, is reported below.
+            Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hComm = PACNET.UART.Open("")
         Result = WriteDO(hComm, Slot, Start_Channel, Value)
@@ -46,9 +52,14 @@ Public Class Form1
         End If
 
         'write DO module 2
-        Slot = CInt(Me.cmbSlot2.Text)
-        Start_Channel = CInt(Me.txtChannel2.Text)
-        Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+        Try
+            Slot = CInt(Me.cmbSlot2.Text)
+            Start_Channel = CInt(Me.txtChannel2.Text)
+            Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         ' Module 2 gets a zero handle, not the UART handle opened for module 1.
         Result = WriteDO(0, Slot, Start_Channel, Value)
@@ -68,8 +79,13 @@ Public Class Form1
         Dim hComm As IntPtr
         Dim Result As Boolean
 
-        Slot = CInt(Me.cmbSlot.Text)
-        Start_Channel = CInt(Me.txtChannel.Text)
+        Try
+            Slot = CInt(Me.cmbSlot.Text)
+            Start_Channel = CInt(Me.txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hComm = PACNET.UART.Open("")
         ' Clear is the same write with a value of zero; the value box is not read.
@@ -84,8 +100,13 @@ Public Class Form1
         End If
 
         'write DO module 2
-        Slot = CInt(Me.cmbSlot2.Text)
-        Start_Channel = CInt(Me.txtChannel2.Text)
+        Try
+            Slot = CInt(Me.cmbSlot2.Text)
+            Start_Channel = CInt(Me.txtChannel2.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         Result = WriteDO(0, Slot, Start_Channel, 0)
 
@@ -106,9 +127,14 @@ Public Class Form1
         Dim Result As Boolean
         Dim Value As UInteger
 
-        Slot = CInt(Me.cmbSlot.Text)
-        Start_Channel = CInt(Me.txtChannel.Text)
-        Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+        Try
+            Slot = CInt(Me.cmbSlot.Text)
+            Start_Channel = CInt(Me.txtChannel.Text)
+            Value = Convert.ToUInt32(Me.txtValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hComm = PACNET.UART.Open("")
         ' Only module 1 uses WriteDO_MF; module 2 below still goes through WriteDO.
@@ -123,9 +149,14 @@ Public Class Form1
         End If
 
         'write DO module 2
-        Slot = CInt(Me.cmbSlot2.Text)
-        Start_Channel = CInt(Me.txtChannel2.Text)
-        Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+        Try
+            Slot = CInt(Me.cmbSlot2.Text)
+            Start_Channel = CInt(Me.txtChannel2.Text)
+            Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         Result = WriteDO(0, Slot, Start_Channel, Value)
         If Result = False Then
@@ -144,8 +175,13 @@ Public Class Form1
         Dim hComm As IntPtr
         Dim Result As Boolean
 
-        Slot = CInt(Me.cmbSlot.Text)
-        Start_Channel = CInt(Me.txtChannel.Text)
+        Try
+            Slot = CInt(Me.cmbSlot.Text)
+            Start_Channel = CInt(Me.txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         hComm = PACNET.UART.Open("")
         Result = WriteDO_MF(hComm, Slot, Start_Channel, 0)
@@ -159,8 +195,13 @@ Public Class Form1
         End If
 
         'write DO module 2
-        Slot = CInt(Me.cmbSlot2.Text)
-        Start_Channel = CInt(Me.txtChannel2.Text)
+        Try
+            Slot = CInt(Me.cmbSlot2.Text)
+            Start_Channel = CInt(Me.txtChannel2.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         Result = WriteDO(0, Slot, Start_Channel, 0)
 

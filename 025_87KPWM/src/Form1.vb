@@ -6,8 +6,8 @@ Public Class Form1
     ''' </summary>
     Dim slotIndex As Integer = 7
     ''' <summary>
-    ''' One entry per channel, 0 or 1. Every start command sends all eight entries, not only the
-    ''' channel that changed.
+    ''' One entry per channel, 0 or 1, as last set or read. Every start command sends all eight
+    ''' entries, not only the channel that changed.
     ''' </summary>
     Private Shared pwmStartBit(7) As Byte
     ''' <summary>
@@ -64,12 +64,14 @@ Public Class Form1
                     ' check box is only being updated to match what was read back.
                     Byactivated = False
                     ckEnPWM(i).Checked = True
+                    pwmStartBit(i) = 1
                     Byactivated = True
                 Else
                     lbPWM(i).Text = "OFF"
                     lbPWM(i).BackColor = Color.Gray
                     Byactivated = False
                     ckEnPWM(i).Checked = False
+                    pwmStartBit(i) = 0
                     Byactivated = True
                 End If
 
@@ -95,19 +97,23 @@ Public Class Form1
         Dim bRet As Boolean = False
 
         hPort = UART.Open("")
-        ' Empty or non-numeric text throws here, before any setting is sent.
-        bRet = PWM.SetPWMFrequency(hPort, slotIndex, chIndex, Convert.ToUInt32(txtHz(chIndex).Text))
-        If bRet = False Then
-            Dim ErrCode As UInteger = ErrHandling.GetLastError
-            MessageBox.Show(CType(ErrCode, ErrCode).ToString & vbLf & _
-                "Error Code: 0x" & ErrCode.ToString("X"))
-        Else
-            bRet = PWM.SetPWMDuty(hPort, slotIndex, chIndex, Convert.ToSingle(txtDuty(chIndex).Text))
-            bRet = PWM.SetPWMPulseCount(hPort, slotIndex, chIndex, Convert.ToInt32(txtCnt(chIndex).Text))
-            bRet = PWM.SetPWMMode(hPort, slotIndex, chIndex, CShort(cboMode(chIndex).SelectedIndex))
-            ' Read Back Configuration 
-            GetPWMConfig(chIndex)
-        End If
+        ' Empty or non-numeric text is reported when it is reached, and the port is still closed.
+        Try
+            bRet = PWM.SetPWMFrequency(hPort, slotIndex, chIndex, Convert.ToUInt32(txtHz(chIndex).Text))
+            If bRet = False Then
+                Dim ErrCode As UInteger = ErrHandling.GetLastError
+                MessageBox.Show(CType(ErrCode, ErrCode).ToString & vbLf & _
+                    "Error Code: 0x" & ErrCode.ToString("X"))
+            Else
+                bRet = PWM.SetPWMDuty(hPort, slotIndex, chIndex, Convert.ToSingle(txtDuty(chIndex).Text))
+                bRet = PWM.SetPWMPulseCount(hPort, slotIndex, chIndex, Convert.ToInt32(txtCnt(chIndex).Text))
+                bRet = PWM.SetPWMMode(hPort, slotIndex, chIndex, CShort(cboMode(chIndex).SelectedIndex))
+                ' Read Back Configuration 
+                GetPWMConfig(chIndex)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
         UART.Close(hPort)
     End Sub
 

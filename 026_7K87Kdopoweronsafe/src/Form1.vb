@@ -52,6 +52,11 @@ Public Class Form1
         ' The open string has the form "port,baud", for example "COM3,9600". Both parts come
         ' straight from the combo box text.
         hPort = PACNET.UART.Open(cmbCOMPort.Text & "," & cmbBaudRate.Text)
+        If hPort = New IntPtr(-1) Then
+            Dim lngErr As UInt32 = PACNET.ErrHandling.GetLastError()
+            MessageBox.Show(CType(lngErr, PACNET.ErrCode).ToString + vbLf + "Error Code: 0x" + lngErr.ToString("X"))
+            Exit Sub
+        End If
         btnOpen.Enabled = False
         btnClose.Enabled = True
 
@@ -68,8 +73,8 @@ Public Class Form1
         ' Index 1 is "9600" in the designer's list, so reordering those items changes this
         ' default.
         cmbBaudRate.SelectedIndex = 1
-        ' The panel holds every module button. Keeping it disabled until Open means no PAC_IO call
-        ' runs before a port handle exists.
+        ' The panel holds every module button. Keeping it disabled until Open succeeds means no
+        ' PAC_IO call runs before a port handle exists.
         panel1.Enabled = False
         btnClose.Enabled = False
     End Sub

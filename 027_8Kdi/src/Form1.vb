@@ -6,9 +6,14 @@ Public Class Form1
         Dim DI_value As UInt32
         Dim ret As Boolean
 
-        ' CInt throws on empty or non-numeric text; the slot box also accepts typed entries.
-        iSlot = CInt(Me.cmbSlot.Text)
-        iChannel = CInt(Me.txtChannel.Text)
+        ' The slot box also accepts typed entries; empty or non-numeric text is reported.
+        Try
+            iSlot = CInt(Me.cmbSlot.Text)
+            iChannel = CInt(Me.txtChannel.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = pac_ReadDI(IntPtr.Zero, iSlot, iChannel, DI_value)
 
         ' On failure txtValue keeps its previous reading.

@@ -51,6 +51,7 @@ Public Class Form1
     Private Sub btnCloseCom_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCloseCom.Click
 
         uart_Close(hPort)
+        hPort = IntPtr.Zero
 
         btnCloseCom.Enabled = False
         btnOpenCom.Enabled = True
@@ -59,9 +60,14 @@ Public Class Form1
 
     Private Sub btnWriteData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteData.Click
         Dim bRes As Boolean
-        ' The write channel is passed before the total channel here. Convert throws on empty or
-        ' non-numeric text, and hPort is still zero if no port has been opened yet.
-        bRes = pac_WriteAO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), Convert.ToInt32(txtWriteChannel.Text), Convert.ToInt32(txtChannel.Text), Convert.ToSingle(txtWriteData.Text))
+        ' The write channel is passed before the total channel here. Empty or non-numeric text is
+        ' reported, and hPort is still zero if no port has been opened yet.
+        Try
+            bRes = pac_WriteAO(hPort, PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text)), Convert.ToInt32(txtWriteChannel.Text), Convert.ToInt32(txtChannel.Text), Convert.ToSingle(txtWriteData.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         If Not bRes Then
             MessageBox.Show("Write data error")
         End If

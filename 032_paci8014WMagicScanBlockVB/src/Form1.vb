@@ -205,8 +205,14 @@ Partial Public Class Form1
 		pac8014W.ConfigMagicScan(slotIndex, chArr, gainArr, scanChCount, sampleRate, scanMode, _
 		 triggerSource, triggerState, realsampleRate)
 		lstMsg.Items.Add([String].Format("The Magic Scan Configurations of I-8014W are:"))
-		' Convert.ToInt16 throws on non-numeric text or values above 32767.
+		' Convert.ToInt16 throws on non-numeric text or values above 32767. A count that hexData
+		' cannot hold is refused, and Start then asks for the configuration again.
 		TargetCnt = Convert.ToInt16(txtTargetCnt.Text)
+		If TargetCnt > hexData.Length Then
+			ConfigFlag = False
+			MessageBox.Show("The total sample count can be at most " & hexData.Length, "Error")
+			Return
+		End If
 		lstMsg.Items.Add([String].Format("Scan channel count = {0}, Total sample count ={1}", scanChCount, TargetCnt))
 		i = 0
 		While i < scanChCount

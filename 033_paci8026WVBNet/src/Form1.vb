@@ -2,7 +2,7 @@ Imports pac8026WNet
 
 Public Class Form1
     Dim slotStr(7) As String
-    Dim slotIndex As Int32
+    Dim slotIndex As Int32 = -1
 
     Private Sub btnExit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnExit.Click
         Application.Exit()
@@ -47,7 +47,7 @@ Public Class Form1
         ' The list position is passed as the gain code, so the order of the cboAIGain items must
         ' match the codes (0 = +/-10V ... 4 = +/-20mA).
         gain1 = cboAIGain.SelectedIndex
-        ' A slot index of -1 means Init failed, so no reads are made.
+        ' A slot index of -1 means no slot was picked or Init failed, so no reads are made.
         If slotIndex <> -1 Then
             i = 0
             While i < 6
@@ -65,10 +65,14 @@ Public Class Form1
                 Math.Max(Threading.Interlocked.Increment(i), (i - 1))
             End While
 
-            ' This call is outside the Try, so a failure here is not caught.
-            pac8026W.ReadDIO(slotIndex, diIn, doOut, gain, diVal)
-            lbDIVal.Text = diIn.ToString()
-            lbDOVal.Text = doOut.ToString()
+            Try
+                pac8026W.ReadDIO(slotIndex, diIn, doOut, gain, diVal)
+                lbDIVal.Text = diIn.ToString()
+                lbDOVal.Text = doOut.ToString()
+            Catch [error] As Exception
+                Console.WriteLine([error].Message)
+                timer1.Enabled = False
+            End Try
         End If
 
     End Sub
@@ -91,12 +95,20 @@ Public Class Form1
         ' The channel comes from the button Tag ("0" or "1") and also indexes txtArray, so a Tag
         ' outside 0..1 throws.
         Dim channel As Int16 = Int16.Parse(DirectCast(sender, Control).Tag.ToString)
-        ' Convert.ToSingle throws on text that is not a number.
-        pac8026W.WriteAO(slotIndex, channel, gain, Convert.ToSingle(txtArray(channel).Text))
+        ' Text that is not a number is reported and nothing is written.
+        Try
+            pac8026W.WriteAO(slotIndex, channel, gain, Convert.ToSingle(txtArray(channel).Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub btnWriteDO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWriteDO.Click
-        pac8026W.WriteDO(slotIndex, Convert.ToInt16(txtDOOut.Text))
+        Try
+            pac8026W.WriteDO(slotIndex, Convert.ToInt16(txtDOOut.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub cboSlotIndex_SelectedIndexChanged_1(ByVal sender As Object, ByVal e As EventArgs) Handles cboSlotIndex.SelectedIndexChanged
@@ -119,13 +131,21 @@ Public Class Form1
     Private Sub button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles button1.Click
 
         Dim gain As Int16 = cboAOGain.SelectedIndex
-        pac8026W.WriteAO(slotIndex, 0, gain, Convert.ToSingle(txtAO0.Text))
+        Try
+            pac8026W.WriteAO(slotIndex, 0, gain, Convert.ToSingle(txtAO0.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
 
         Dim gain As Int16 = cboAOGain.SelectedIndex
-        pac8026W.WriteAO(slotIndex, 1, gain, Convert.ToSingle(txtAO1.Text))
+        Try
+            pac8026W.WriteAO(slotIndex, 1, gain, Convert.ToSingle(txtAO1.Text))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 
     Private Sub button2_Click_1(ByVal sender As Object, ByVal e As EventArgs)
