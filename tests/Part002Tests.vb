@@ -57,4 +57,15 @@ Public Class Part002Tests
         SetText("txtDOValue", "100")
         Assert.That(ClickForMessage("btnWrite_MF"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
     End Sub
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsReadOrWritten()
+        OpenPort()
+        SetText("txtAddress", "")
+        Assert.That(ClickForMessage("btnRead"), Does.Contain(""""""))
+        Assert.That(ClickForMessage("btnWrite"), Does.Contain(""""""))
+        SetText("txtAddress", "1")
+        SetText("txtDOValue", "xyz")
+        Assert.That(ClickForMessage("btnWrite_MF"), [Is].Not.Null.And.Not.EqualTo("Write data error"))
+        Assert.That(Rack.Read(Remote, "DO"), [Is].EqualTo(0))
+    End Sub
 End Class

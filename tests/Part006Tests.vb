@@ -77,4 +77,14 @@ Public Class Part006Tests
         Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
         Assert.That(Rack.Read(Slot, "PWM_START"), [Is].EqualTo(7))
     End Sub
+    <Test>
+    Public Sub AnEmptyAddressOrValueIsReportedAndNothingIsSent()
+        Click("btnOpen")
+        SetText("txtHz1", "")
+        Assert.That(ClickForMessage("btnPWM1"), [Is].Not.Null)
+        SetText("txtAddress", "")
+        Assert.That(ClickForMessage("btnRead"), [Is].Not.Null)
+        Assert.That(ClickForMessage("btnSavePWM"), [Is].Not.Null)
+        Assert.That(Rack.Read(Slot, "PWM_FREQ1"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -46,6 +46,16 @@ Public Class Part008Tests
     End Sub
 
     <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsSet()
+        Pick("cboSlotIndex", 0)
+        SetText("txtHz2", "")
+        Assert.That(ClickForMessage("button3"), Does.Contain(""""""))
+        SetText("txtCnt2", "x")
+        Assert.That(ClickForMessage("btnSetCnt_2"), [Is].Not.Null)
+        Assert.That({Rack.Read(0, "HZ2"), Rack.Read(0, "BURST2")}, [Is].EqualTo({0, 0}))
+    End Sub
+
+    <Test>
     Public Sub AContinuousChannelRunsFromStartToStop()
         Pick("cboSlotIndex", 0)
         Pick("cboMode1", 1)

@@ -104,4 +104,14 @@ Public Class Part009Tests
         Assert.That(Find(Of Panel)("panel1").Enabled, [Is].False)
         Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
     End Sub
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsSent()
+        Open()
+        SetText("txtValue", "")
+        Assert.That(ClickForMessage("btnWrite"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        SetText("txtValue", "1")
+        SetText("txtbWTDTimeout", "x")
+        Assert.That(ClickForMessage("btnCfgWDT"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        Assert.That(Rack.Read(Slot, "AO0"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -63,4 +63,14 @@ Public Class Part018Tests
         Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
         Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
     End Sub
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsRead()
+        Rack.Write(Remote, "CNT0", 42)
+        OpenPort()
+        SetText("txtChannel", "")
+        Assert.That(ClickForMessage("btnReadCnt"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        SetText("txtAddress", "")
+        Assert.That(ClickForMessage("btnClearCnt"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        Assert.That(Rack.Read(Remote, "CNT0"), [Is].EqualTo(42))
+    End Sub
 End Class

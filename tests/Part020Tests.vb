@@ -64,4 +64,14 @@ Public Class Part020Tests
         Assert.That(ClickForMessage("btnRead_MF"), [Is].EqualTo("InvalidSlot" & vbLf & "Error Code: 0x2"))
         Assert.That({Text("txtDIValue"), Text("txtDIValue2")}, [Is].EqualTo({"E1", ""}))
     End Sub
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndThatModuleIsLeftAlone()
+        Find(Of ComboBox)("cmbSlot").Text = ""
+        Assert.That(ClickForMessage("btnWrite"), Does.Contain(""""""))
+        Assert.That(ClickForMessage("btnRead_MF"), Does.Contain(""""""))
+        Find(Of ComboBox)("cmbSlot").Text = "1"
+        SetText("txtDOChannel2", "")
+        Assert.That(ClickForMessage("btnWrite_MF"), Does.Contain(""""""))
+        Assert.That({Rack.Read(1, "DO"), Rack.Read(5, "DO")}, [Is].EqualTo({&HA5, 0}))
+    End Sub
 End Class

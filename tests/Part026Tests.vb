@@ -113,4 +113,14 @@ Public Class Part026Tests
         Click("btnReadSafe")
         Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueDO(HEX): 1234"))
     End Sub
+    <Test>
+    Public Sub AnEmptyBoxIsReportedAndNothingIsSent()
+        Open("8")
+        SetText("txtValue", "")
+        Assert.That(ClickForMessage("btnWrite"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        SetText("txtValue", "1")
+        SetText("txtbWTDTimeout", "x")
+        Assert.That(ClickForMessage("btnCfgWDT"), [Is].Not.Null.And.Not.Contains("Error Code"))
+        Assert.That(Rack.Read(Slot, "DO"), [Is].EqualTo(0))
+    End Sub
 End Class

@@ -93,6 +93,8 @@ Public Class Part032Tests
         Pick("cboSlot", 3)
         SetText("txtTargetCnt", "9000")
         Assert.That(ClickForMessage("btnSet"), [Is].EqualTo("The total sample count can be at most 8192"))
+        SetText("txtTargetCnt", "")
+        Assert.That(ClickForMessage("btnSet"), [Is].Not.Null)
         ShowScanTab()
         Assert.That(ClickForMessage("btnStart"), [Is].EqualTo("Please Configure the Magic Scan Parameters first"))
     End Sub

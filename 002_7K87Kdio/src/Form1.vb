@@ -55,10 +55,15 @@ Public Class Form1
         Dim stationID As Integer
         Dim retval As Boolean
 
-        ' CInt throws on empty or non-numeric text, and nothing here catches it.
-        DiChannel = CInt(txtDIChannel.Text)
-        DoChannel = CInt(txtDOChannel.Text)
-        stationID = CInt(txtAddress.Text)
+        ' Empty or non-numeric text is reported and nothing is read.
+        Try
+            DiChannel = CInt(txtDIChannel.Text)
+            DoChannel = CInt(txtDOChannel.Text)
+            stationID = CInt(txtAddress.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         retval = PAC_IO.ReadDIO(hPort, PAC_IO.PAC_REMOTE_IO(stationID), DiChannel, DoChannel, DiValue, DoValue)
         If retval = False Then
@@ -77,10 +82,15 @@ Public Class Form1
         Dim DoValue As UInteger = 0
         Dim retval As Boolean
 
-        stationID = CInt(txtAddress.Text)
-        DoChannel = CInt(txtDOChannel.Text)
-        ' Parsed as hex, so "FF" becomes 255. Non-hex text or values above FFFFFFFF throw.
-        DoValue = Convert.ToUInt32(txtDOValue.Text, 16)
+        Try
+            stationID = CInt(txtAddress.Text)
+            DoChannel = CInt(txtDOChannel.Text)
+            ' Parsed as hex, so "FF" becomes 255. Non-hex text or values above FFFFFFFF are reported.
+            DoValue = Convert.ToUInt32(txtDOValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         retval = PAC_IO.WriteDO(hPort, PAC_IO.PAC_REMOTE_IO(stationID), DoChannel, DoValue)
 
@@ -97,9 +107,14 @@ Public Class Form1
         Dim stationID As Integer
         Dim retval As Boolean
 
-        DiChannel = CInt(txtDIChannel.Text)
-        DoChannel = CInt(txtDOChannel.Text)
-        stationID = CInt(txtAddress.Text)
+        Try
+            DiChannel = CInt(txtDIChannel.Text)
+            DoChannel = CInt(txtDOChannel.Text)
+            stationID = CInt(txtAddress.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         retval = PAC_IO.ReadDIO_MF(hPort, PAC_IO.PAC_REMOTE_IO(stationID), DiChannel, DoChannel, DiValue, DoValue)
         If retval = False Then
@@ -116,9 +131,14 @@ Public Class Form1
         Dim DoValue As UInteger = 0
         Dim retval As Boolean
 
-        stationID = CInt(txtAddress.Text)
-        DoChannel = CInt(txtDOChannel.Text)
-        DoValue = Convert.ToUInt32(txtDOValue.Text, 16)
+        Try
+            stationID = CInt(txtAddress.Text)
+            DoChannel = CInt(txtDOChannel.Text)
+            DoValue = Convert.ToUInt32(txtDOValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
 
         retval = PAC_IO.WriteDO_MF(hPort, PAC_IO.PAC_REMOTE_IO(stationID), DoChannel, DoValue)
 

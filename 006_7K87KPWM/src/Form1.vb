@@ -37,7 +37,12 @@ Public Class Form1
         Dim bRet As Boolean
         ' The address is read from the text box on every call, so editing it retargets the next
         ' command.
-        bRet = PWM.SavePWMConfig(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)))
+        Try
+            bRet = PWM.SavePWMConfig(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)))
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         If bRet = False Then
             Dim Err As UInteger = ErrHandling.GetLastError()
             MessageBox.Show(CType(Err, ErrCode).ToString & vbLf & "Error Code: 0x" & Err.ToString("X"))
@@ -92,22 +97,26 @@ Public Class Form1
 
         Dim bRet As Boolean = False
         ' Frequency is sent first, and duty, burst count and mode follow only if it succeeded.
-        ' Non-numeric text in any field throws before its own call is made.
-        bRet = PWM.SetPWMFrequency(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToUInt32(hz(id).Text))
+        ' Non-numeric text in any field is reported before its own call is made.
+        Try
+            bRet = PWM.SetPWMFrequency(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToUInt32(hz(id).Text))
 
-        If bRet = False Then
-            Dim Err As UInteger = ErrHandling.GetLastError()
-            MessageBox.Show(CType(Err, ErrCode).ToString & vbLf & "Error Code: 0x" & Err.ToString("X"))
-        Else
+            If bRet = False Then
+                Dim Err As UInteger = ErrHandling.GetLastError()
+                MessageBox.Show(CType(Err, ErrCode).ToString & vbLf & "Error Code: 0x" & Err.ToString("X"))
+            Else
 
-            ' Each of these three results overwrites the last and none is checked. The read-back
-            ' below shows what the module actually holds.
-            bRet = PWM.SetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToSingle(txtHZ(id).Text))
-            bRet = PWM.SetPWMPulseCount(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToInt32(cntText(id).Text))
-            bRet = PWM.SetPWMMode(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, CShort(cbMode(id).SelectedIndex))
+                ' Each of these three results overwrites the last and none is checked. The read-back
+                ' below shows what the module actually holds.
+                bRet = PWM.SetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToSingle(txtHZ(id).Text))
+                bRet = PWM.SetPWMPulseCount(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToInt32(cntText(id).Text))
+                bRet = PWM.SetPWMMode(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, CShort(cbMode(id).SelectedIndex))
 
-            GetPWMConfig(id)
-        End If
+                GetPWMConfig(id)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
 
     End Sub
     Private Sub GetPWMConfig(ByVal chIndex As Short)
@@ -201,7 +210,12 @@ Public Class Form1
             For i = 0 To 7
                 startBit = startBit + (pwmStartBit(i) << i)
             Next
-            bRet = PWM.SetPWMStart(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), startBit)
+            Try
+                bRet = PWM.SetPWMStart(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), startBit)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                Exit Sub
+            End Try
 
 
             If bRet = False Then
@@ -253,7 +267,12 @@ Public Class Form1
         Dim pwmActivated(7) As Byte
 
         Dim bRet As Boolean = False
-        bRet = PWM.GetPWMDIOStatus(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), diStatus, pwmActivated)
+        Try
+            bRet = PWM.GetPWMDIOStatus(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), diStatus, pwmActivated)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         If bRet = False Then
             Dim Err As UInteger = ErrHandling.GetLastError()
             MessageBox.Show(CType(Err, ErrCode).ToString & vbLf & "Error Code: 0x" & Err.ToString("X"))

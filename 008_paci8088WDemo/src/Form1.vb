@@ -150,9 +150,13 @@ Public Class Form1
 
         ' The Tag picks both the channel and the matching txtCnt box.
         index = Short.Parse(DirectCast(sender, Button).Tag.ToString())
-        ' Convert.ToUInt16 throws FormatException on non-numeric text and OverflowException below
-        ' 0 or above 65535. Nothing here catches either.
-        count = Convert.ToUInt16(cntBox(index).Text)
+        ' Non-numeric text, or a count below 0 or above 65535, is reported and nothing is sent.
+        Try
+            count = Convert.ToUInt16(cntBox(index).Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         '   set count 
         SetBurstCount(slotIndex, index, count)
     End Sub
@@ -249,10 +253,15 @@ Public Class Form1
         Dim valueH As UInt16 = 0
 
         index = Short.Parse(DirectCast(sender, Button).Tag.ToString())
-        ' CUInt and CUShort round a read-back such as "1000.5" to a whole number.
-        Hz = CUInt(HzBox(index).Text)
-        ' Duty is a UInt16, so values above 65535 or below 0 throw OverflowException.
-        Duty = CUShort(DutyBox(index).Text)
+        ' CUInt and CUShort round a read-back such as "1000.5" to a whole number. Text that is not
+        ' a number, or a duty above 65535 or below 0, is reported and nothing is set.
+        Try
+            Hz = CUInt(HzBox(index).Text)
+            Duty = CUShort(DutyBox(index).Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         '   Set pulse out Hz and Duty 
         SetPWMDuty(slotIndex, index, Hz, Duty)
 

@@ -60,7 +60,7 @@ Public Class Form1
         panel1.Enabled = False
     End Sub
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
 
         If PAC_IO.WriteAO(hPort, iAddress, iCurrentCh, iTotalCh, fValue) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
@@ -69,15 +69,20 @@ Public Class Form1
             Exit Sub
         End If
     End Sub
-    Private Sub GetTxtValue()
-        ' Convert throws on empty or non-numeric text, and all four boxes are parsed even for the
-        ' watchdog buttons. A bad value in txtValue therefore blocks Reset WDT as well.
-        iAddress = PAC_IO.PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))
-        iCurrentCh = Convert.ToInt32(txtCurrentCH.Text)
-        iTotalCh = Convert.ToInt32(txtTotalCH.Text)
-        fValue = Convert.ToSingle(txtValue.Text)
-
-    End Sub
+    Private Function GetTxtValue() As Boolean
+        ' Empty or non-numeric text is reported and gives False, and all four boxes are parsed even
+        ' for the watchdog buttons. A bad value in txtValue therefore blocks Reset WDT as well.
+        Try
+            iAddress = PAC_IO.PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))
+            iCurrentCh = Convert.ToInt32(txtCurrentCH.Text)
+            iTotalCh = Convert.ToInt32(txtTotalCH.Text)
+            fValue = Convert.ToSingle(txtValue.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return False
+        End Try
+        Return True
+    End Function
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Load runs after the constructor. When more than three ports are listed, this replaces
@@ -92,7 +97,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         ' Declared locally so a read never overwrites the field fValue that the write buttons
         ' send. If the call fails, 0 is shown.
         Dim fValue As Single = 0.0
@@ -106,7 +111,7 @@ Public Class Form1
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
 
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         If PAC_IO.WriteAO(hPort, iAddress, iCurrentCh, iTotalCh, 0.0) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
             MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))
@@ -116,12 +121,17 @@ Public Class Form1
     End Sub
 
     Private Sub btnCfgWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCfgWDT.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
 
         Dim timeoutvalue As Integer = 0
         Dim ret As Boolean
         ' The label gives the unit as 0.1 s, so the default 50 means 5 s.
-        timeoutvalue = Convert.ToInt32(txtbWTDTimeout.Text)
+        Try
+            timeoutvalue = Convert.ToInt32(txtbWTDTimeout.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         ret = PAC_IO.SetModuleWDTConfig(hPort, iAddress, 1, timeoutvalue, 0)
         If ret = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
@@ -132,7 +142,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnGetWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetWDT.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         Dim Timeout As Integer = 0
         Dim TimeoutValue As Integer = 0
         Dim TDT As Short = 0
@@ -147,7 +157,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRestWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestWDT.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         If PAC_IO.ResetModuleWDT(hPort, iAddress) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
             MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))
@@ -156,7 +166,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRefreshWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefreshWDT.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         If PAC_IO.RefreshModuleWDT(hPort, iAddress) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
             MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))
@@ -165,7 +175,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadPower.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         Dim fValue As Single = 0.0
         If PAC_IO.ReadModulePowerOnValueAO(hPort, iAddress, iCurrentCh, iTotalCh, fValue) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
@@ -176,7 +186,7 @@ Public Class Form1
 
     Private Sub btnWritePower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWritePower.Click
 
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
 
         If PAC_IO.WriteModulePowerOnValueAO(hPort, iAddress, iCurrentCh, iTotalCh, fValue) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
@@ -187,7 +197,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSafe.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         Dim fValue As Single = 0.0
         If PAC_IO.ReadModuleSafeValueAO(hPort, iAddress, iCurrentCh, iTotalCh, fValue) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
@@ -197,7 +207,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWriteSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteSafe.Click
-        GetTxtValue()
+        If Not GetTxtValue() Then Exit Sub
         If PAC_IO.WriteModuleSafeValueAO(hPort, iAddress, iCurrentCh, iTotalCh, fValue) = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
             MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))

@@ -73,14 +73,18 @@ Partial Public Class Form1
 		Dim uErr As UInteger
 		Dim i16Addr As Integer
         
-		' Convert.ToInt16 throws on non-numeric text or values outside -32768..32767; "01" gives
-		' 1.
-		i16Addr = Convert.ToInt16(txtAddress.Text)
+		' Text that is not a number from -32768 to 32767 is reported; "01" gives 1.
+		Try
+			i16Addr = Convert.ToInt16(txtAddress.Text)
         	
-		bRet = PAC_IO.ReadCNT(hPort, _
-		                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
-		                      Convert.ToInt16(txtChannel.Text), _
-		                      uCount)
+			bRet = PAC_IO.ReadCNT(hPort, _
+			                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
+			                      Convert.ToInt16(txtChannel.Text), _
+			                      uCount)
+		Catch ex As Exception
+			MessageBox.Show(ex.Message)
+			Exit Sub
+		End Try
 		                      
 		If bRet = False Then
 			uErr = ErrHandling.GetLastError()
@@ -101,11 +105,16 @@ Partial Public Class Form1
 		Dim uErr As UInteger
 		Dim i16Addr As Integer
         
-		i16Addr = Convert.ToInt16(txtAddress.Text)
+		Try
+			i16Addr = Convert.ToInt16(txtAddress.Text)
         	
-		bRet = PAC_IO.ClearCNT(hPort, _
-		                       PAC_IO.PAC_REMOTE_IO(i16Addr), _
-		                       Convert.ToInt16(txtChannel.Text))
+			bRet = PAC_IO.ClearCNT(hPort, _
+			                       PAC_IO.PAC_REMOTE_IO(i16Addr), _
+			                       Convert.ToInt16(txtChannel.Text))
+		Catch ex As Exception
+			MessageBox.Show(ex.Message)
+			Exit Sub
+		End Try
 		                      
 		If bRet = False Then
 			uErr = ErrHandling.GetLastError()
@@ -127,12 +136,17 @@ Partial Public Class Form1
 		Dim uErr As UInteger
 		Dim i16Addr As Integer
         
-		i16Addr = Convert.ToInt16(txtAddress.Text)
+		Try
+			i16Addr = Convert.ToInt16(txtAddress.Text)
         	
-		bRet = PAC_IO.ReadCNTOverflow(hPort, _
-		                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
-		                      Convert.ToInt16(txtChannel.Text), _
-		                      uCount)
+			bRet = PAC_IO.ReadCNTOverflow(hPort, _
+			                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
+			                      Convert.ToInt16(txtChannel.Text), _
+			                      uCount)
+		Catch ex As Exception
+			MessageBox.Show(ex.Message)
+			Exit Sub
+		End Try
 		                      
 		If bRet = False Then
 			uErr = ErrHandling.GetLastError()

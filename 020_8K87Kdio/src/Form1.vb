@@ -9,14 +9,20 @@ Public Class Form1
     'sub create button write DO
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
         Dim Channel As Integer
-        ' CType throws if the slot text is empty or not a number, so no handle is opened when no
-        ' slot is chosen.
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        ' This field holds the total DO channel count, not the index of one channel.
-        Channel = CType(txtDOChannel.Text, Integer)
-        ' The DO value is read as hexadecimal, so "1A" gives 26. Empty or non-hex text throws
-        ' here, before any I/O.
-        Dim DoVal As UInt32 = Convert.ToUInt32(txtDOValue.Text, 16)
+        Dim Slot As Integer
+        Dim DoVal As UInt32
+        ' Empty or non-numeric text is reported, so no handle is opened when no slot is chosen.
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            ' This field holds the total DO channel count, not the index of one channel.
+            Channel = CType(txtDOChannel.Text, Integer)
+            ' The DO value is read as hexadecimal, so "1A" gives 26. Empty or non-hex text is
+            ' reported here, before any I/O.
+            DoVal = Convert.ToUInt32(txtDOValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ' The 87K module is reached through a UART handle that is opened for each click and closed
         ' right after the call.
         Dim hComm As IntPtr = UART.Open("")
@@ -28,9 +34,14 @@ Public Class Form1
             MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
         End If
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel = CType(txtDOChannel2.Text, Integer)
-        DoVal = Convert.ToUInt32(txtDOValue2.Text, 16)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel = CType(txtDOChannel2.Text, Integer)
+            DoVal = Convert.ToUInt32(txtDOValue2.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ' The 8K module is passed IntPtr.Zero as its handle, and no UART is opened for it.
         ret = PAC_IO.WriteDO(IntPtr.Zero, Slot, Channel, DoVal)
         If Not ret Then
@@ -41,8 +52,14 @@ Public Class Form1
     'sub create button clear DO
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Dim Channel As Integer
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        Channel = CType(txtDOChannel.Text, Integer)
+        Dim Slot As Integer
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            Channel = CType(txtDOChannel.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim hComm As IntPtr = UART.Open("")
         ' Clear writes the value 0 with the same slot and channel count that Write DO uses.
         Dim ret As Boolean = PAC_IO.WriteDO(hComm, Slot, Channel, 0)
@@ -52,8 +69,13 @@ Public Class Form1
             MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
         End If
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel = CType(txtDOChannel2.Text, Integer)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel = CType(txtDOChannel2.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = PAC_IO.WriteDO(IntPtr.Zero, Slot, Channel, 0)
         If Not ret Then
             Dim ec As UInt32 = ErrHandling.GetLastError()
@@ -62,9 +84,15 @@ Public Class Form1
     End Sub
     'sub create button read DI
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        Dim Channel_DO As Integer = CType(txtDOChannel.Text, Integer)
-        Dim Channel_Di As Integer = CType(txtDIChannel.Text, Integer)
+        Dim Slot, Channel_DO, Channel_Di As Integer
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            Channel_DO = CType(txtDOChannel.Text, Integer)
+            Channel_Di = CType(txtDIChannel.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim DiVal As UInt32, DoVal As UInt32
         Dim hComm As IntPtr = UART.Open("")
         ' DiVal and DoVal are both filled, but only DiVal is displayed.
@@ -77,9 +105,14 @@ Public Class Form1
         ' DiVal is shown even when ret is False, so 255 appears as "FF".
         txtDIValue.Text = DiVal.ToString("X")
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel_DO = CType(txtDOChannel2.Text, Integer)
-        Channel_Di = CType(txtDIChannel2.Text, Integer)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel_DO = CType(txtDOChannel2.Text, Integer)
+            Channel_Di = CType(txtDIChannel2.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
         If Not ret Then
             Dim ec As UInt32 = ErrHandling.GetLastError()
@@ -91,9 +124,16 @@ Public Class Form1
     'sub create button write DO_MF
     Private Sub btnWrite_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite_MF.Click
         Dim Channel As Integer
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        Channel = CType(txtDOChannel.Text, Integer)
-        Dim DoVal As UInt32 = Convert.ToUInt32(txtDOValue.Text, 16)
+        Dim Slot As Integer
+        Dim DoVal As UInt32
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            Channel = CType(txtDOChannel.Text, Integer)
+            DoVal = Convert.ToUInt32(txtDOValue.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim hComm As IntPtr = UART.Open("")
         ' Only the 87K module goes through the _MF calls. The 8K module below uses the same
         ' WriteDO as btnWrite.
@@ -104,9 +144,14 @@ Public Class Form1
             MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
         End If
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel = CType(txtDOChannel2.Text, Integer)
-        DoVal = Convert.ToUInt32(txtDOValue2.Text, 16)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel = CType(txtDOChannel2.Text, Integer)
+            DoVal = Convert.ToUInt32(txtDOValue2.Text, 16)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = PAC_IO.WriteDO(IntPtr.Zero, Slot, Channel, DoVal)
         If Not ret Then
             Dim ec As UInt32 = ErrHandling.GetLastError()
@@ -116,8 +161,14 @@ Public Class Form1
     'sub create button clear DO_MF
     Private Sub btnClear_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear_MF.Click
         Dim Channel As Integer
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        Channel = CType(txtDOChannel.Text, Integer)
+        Dim Slot As Integer
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            Channel = CType(txtDOChannel.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim hComm As IntPtr = UART.Open("")
         Dim ret As Boolean = PAC_IO.WriteDO_MF(hComm, Slot, Channel, 0)
         UART.Close(hComm)
@@ -126,8 +177,13 @@ Public Class Form1
             MessageBox.Show(CType(ec, ErrCode).ToString + ControlChars.Lf + "Error Code: 0x" + ec.ToString("X"))
         End If
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel = CType(txtDOChannel2.Text, Integer)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel = CType(txtDOChannel2.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = PAC_IO.WriteDO(IntPtr.Zero, Slot, Channel, 0)
         If Not ret Then
             Dim ec As UInt32 = ErrHandling.GetLastError()
@@ -136,9 +192,15 @@ Public Class Form1
     End Sub
     'sub create button read DI_MF
     Private Sub btnRead_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead_MF.Click
-        Dim Slot As Integer = CType(cmbSlot.Text, Integer)
-        Dim Channel_DO As Integer = CType(txtDOChannel.Text, Integer)
-        Dim Channel_Di As Integer = CType(txtDIChannel.Text, Integer)
+        Dim Slot, Channel_DO, Channel_Di As Integer
+        Try
+            Slot = CType(cmbSlot.Text, Integer)
+            Channel_DO = CType(txtDOChannel.Text, Integer)
+            Channel_Di = CType(txtDIChannel.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         Dim DiVal As UInt32, DoVal As UInt32
         Dim hComm As IntPtr = UART.Open("")
         ' The 87K read uses ReadDIO_MF, but the 8K read further down uses plain ReadDIO.
@@ -150,9 +212,14 @@ Public Class Form1
         End If
         txtDIValue.Text = DiVal.ToString("X")
 
-        Slot = CType(cmbSlot2.Text, Integer)
-        Channel_DO = CType(txtDOChannel2.Text, Integer)
-        Channel_Di = CType(txtDIChannel2.Text, Integer)
+        Try
+            Slot = CType(cmbSlot2.Text, Integer)
+            Channel_DO = CType(txtDOChannel2.Text, Integer)
+            Channel_Di = CType(txtDIChannel2.Text, Integer)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return
+        End Try
         ret = PAC_IO.ReadDIO(IntPtr.Zero, Slot, Channel_Di, Channel_DO, DiVal, DoVal)
         If Not ret Then
             Dim ec As UInt32 = ErrHandling.GetLastError()

@@ -8,18 +8,24 @@ Public Class Form1
 
     ''' <summary>
     ''' All three boxes are parsed together, so a bad entry in any one of them, even the DO value,
-    ''' stops the watchdog buttons as well. Handlers call this first, so fields never carry values
-    ''' from an earlier click.
+    ''' stops the watchdog buttons as well: it is reported and gives False. Handlers call this
+    ''' first and stop on False, so fields never carry values from an earlier click.
     ''' </summary>
-    Private Sub GetTextValue()
-        ' The typed number is read as decimal and passed through PAC_REMOTE_IO. Every PAC_IO call
-        ' below gets that result, not the raw number.
-        iAddress = PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))
-        ' Parsed as base 16. For example, the default "ffff" becomes 65535 (0xFFFF). Text that is
-        ' not hex, or is longer than eight hex digits, throws here before any module call.
-        lDO_Value = Convert.ToUInt32(txtValue.Text, 16)
-        iTotalCh = Convert.ToInt32(txtChannels.Text)
-    End Sub
+    Private Function GetTextValue() As Boolean
+        Try
+            ' The typed number is read as decimal and passed through PAC_REMOTE_IO. Every PAC_IO
+            ' call below gets that result, not the raw number.
+            iAddress = PAC_REMOTE_IO(Convert.ToInt32(txtAddress.Text))
+            ' Parsed as base 16. For example, the default "ffff" becomes 65535 (0xFFFF). Text that
+            ' is not hex, or is longer than eight hex digits, is reported before any module call.
+            lDO_Value = Convert.ToUInt32(txtValue.Text, 16)
+            iTotalCh = Convert.ToInt32(txtChannels.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Return False
+        End Try
+        Return True
+    End Function
 
 
     Public Sub New()
@@ -89,7 +95,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteDO(hPort, iAddress, iTotalCh, lDO_Value)
 
@@ -104,7 +110,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As UInt32 = 0
@@ -121,7 +127,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         ' Clear writes 0 to every output, whatever the value box holds.
         bRet = WriteDO(hPort, iAddress, iTotalCh, 0)
@@ -139,11 +145,16 @@ Public Class Form1
 
 #Region "WDT, PowerOn and Safe Value"
     Private Sub btnCfgWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCfgWDT.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         Dim cntTimeoutValue As Integer = 0
         ' The label gives the unit as 0.1 s, so the default 50 means 5 seconds.
-        cntTimeoutValue = Convert.ToInt32(txtbWTDTimeout.Text)
+        Try
+            cntTimeoutValue = Convert.ToInt32(txtbWTDTimeout.Text)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
+        End Try
         bRet = SetModuleWDTConfig(hPort, iAddress, 1, cntTimeoutValue, 0)
         If bRet = False Then
             Dim lngErr As UInt32 = PACNET.ErrHandling.GetLastError()
@@ -153,7 +164,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnGetWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetWDT.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         Dim cntTimeoutValue As Integer = 0
         Dim status As Integer = 0
@@ -172,7 +183,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRestWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestWDT.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = ResetModuleWDT(hPort, iAddress)
         If bRet = False Then
@@ -183,7 +194,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnRefreshWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefreshWDT.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = RefreshModuleWDT(hPort, iAddress)
 
@@ -195,7 +206,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadPower.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As Long = 0
@@ -211,7 +222,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWritePower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWritePower.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteModulePowerOnValueDO(hPort, iAddress, iTotalCh, lDO_Value)
 
@@ -223,7 +234,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSafe.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As Long = 0
@@ -238,7 +249,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWriteSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteSafe.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         bRet = WriteModuleSafeValueDO(hPort, iAddress, iTotalCh, lDO_Value)
@@ -257,7 +268,7 @@ Public Class Form1
     ''' instead.
     ''' </summary>
     Private Sub btnWrite_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteDO_MF(hPort, iAddress, iTotalCh, lDO_Value)
 
@@ -269,7 +280,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnClear_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteDO_MF(hPort, iAddress, iTotalCh, 0)
 
@@ -284,7 +295,7 @@ Public Class Form1
 
 
     Private Sub btnRead_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As UInt32 = 0
@@ -299,7 +310,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadPower_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadPower_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As Long = 0
@@ -314,7 +325,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWritePower_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWritePower_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteModulePowerOnValueDO_MF(hPort, iAddress, iTotalCh, lDO_Value)
 
@@ -326,7 +337,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnReadSafe_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSafe_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
 
         Dim bRet As Boolean
         Dim r_Value As Long = 0
@@ -341,7 +352,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWriteSafe_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteSafe_MF.Click
-        GetTextValue()
+        If Not GetTextValue() Then Exit Sub
         Dim bRet As Boolean
         bRet = WriteModuleSafeValueDO_MF(hPort, iAddress, iTotalCh, lDO_Value)
 

@@ -191,7 +191,13 @@ Partial Public Class Form1
 			 chArr(i), gainArr(i)))
 			i += 1
 		End While
-		sampleRate = Convert.ToSingle(txtSampleRate.Text)
+		Try
+			sampleRate = Convert.ToSingle(txtSampleRate.Text)
+		Catch ex As Exception
+			ConfigFlag = False
+			MessageBox.Show(ex.Message, "Error")
+			Return
+		End Try
 		' The mode is 1-based, so ModeStr is indexed with scanMode - 1.
 		scanMode = CType(cboScanMode.SelectedIndex + 1, Short)
 		' The combo offers only two items, so the second is mapped to 2. That keeps SourceStr and
@@ -205,9 +211,15 @@ Partial Public Class Form1
 		pac8014W.ConfigMagicScan(slotIndex, chArr, gainArr, scanChCount, sampleRate, scanMode, _
 		 triggerSource, triggerState, realsampleRate)
 		lstMsg.Items.Add([String].Format("The Magic Scan Configurations of I-8014W are:"))
-		' Convert.ToInt16 throws on non-numeric text or values above 32767. A count that hexData
-		' cannot hold is refused, and Start then asks for the configuration again.
-		TargetCnt = Convert.ToInt16(txtTargetCnt.Text)
+		' Non-numeric text, a value above 32767 or a count that hexData cannot hold is refused, and
+		' Start then asks for the configuration again.
+		Try
+			TargetCnt = Convert.ToInt16(txtTargetCnt.Text)
+		Catch ex As Exception
+			ConfigFlag = False
+			MessageBox.Show(ex.Message, "Error")
+			Return
+		End Try
 		If TargetCnt > hexData.Length Then
 			ConfigFlag = False
 			MessageBox.Show("The total sample count can be at most " & hexData.Length, "Error")
@@ -227,8 +239,7 @@ Partial Public Class Form1
 			lstMsg.Items.Add([String].Format("Trigger State = {0} ( No need for External Trigger Signal )", triggerState))
 		End If
 		lstMsg.Items.Add([String].Format("Set Sample Rate = {0}  Real Sample Rate = {1}", sampleRate, realsampleRate))
-		' This is set only after every parse and call above succeeds, so an exception there leaves
-		' the flag unchanged.
+		' This is set only after every parse and call above succeeds.
 		ConfigFlag = True
 	End Sub
 	Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
