@@ -30,6 +30,7 @@ Public Class Form1
 
     Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         UART.Close(hPort)
+        hPort = IntPtr.Zero
     End Sub
 
     Private Sub btnSavePWM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePWM.Click
