@@ -66,6 +66,7 @@ Public Class Part001Tests
         SetText("txtDICNTChannel", "16")
         Assert.That(ClickForMessage("btnReadCnt"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+
     <Test>
     Public Sub AFailedOpenShowsTheErrorAndLeavesThePortClosed()
         SetText("txtBuadRate", "fast")

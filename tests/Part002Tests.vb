@@ -57,6 +57,7 @@ Public Class Part002Tests
         SetText("txtDOValue", "100")
         Assert.That(ClickForMessage("btnWrite_MF"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
     End Sub
+
     <Test>
     Public Sub AnEmptyBoxIsReportedAndNothingIsReadOrWritten()
         OpenPort()

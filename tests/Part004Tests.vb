@@ -60,6 +60,7 @@ Public Class Part004Tests
         Assert.That(shown.OfType(Of Label)().Count(), [Is].EqualTo(8))
         Assert.That(shown.OfType(Of CheckBox)().Count(), [Is].EqualTo(8))
     End Sub
+
     <Test>
     Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
         WriteDO("3")

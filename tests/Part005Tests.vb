@@ -31,6 +31,7 @@ Public Class Part005Tests
         Assert.That(ClickForMessage("btnRead"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
         Assert.That(Text("txtValue2"), [Is].EqualTo("BEEF"))
     End Sub
+
     <Test>
     Public Sub AnEmptySlotIsReportedAndThatModuleIsNotRead()
         Rack.Write(1, "DI", &H1234)

@@ -68,6 +68,7 @@ Public Class Part006Tests
         Assert.That(Rack.Read(Slot, "SAVED_PWM_FREQ4"), [Is].EqualTo(1000))
         Assert.That(Rack.Read(Slot, "SAVED_PWM_DUTY4"), [Is].EqualTo(50))
     End Sub
+
     <Test>
     Public Sub ACheckBoxAfterReadKeepsTheChannelsReadAsRunning()
         Rack.Write(Slot, "PWM_START", 5)
@@ -77,6 +78,7 @@ Public Class Part006Tests
         Find(Of CheckBox)("ckEnPWM1").CheckState = CheckState.Checked
         Assert.That(Rack.Read(Slot, "PWM_START"), [Is].EqualTo(7))
     End Sub
+
     <Test>
     Public Sub AnEmptyAddressOrValueIsReportedAndNothingIsSent()
         Click("btnOpen")

@@ -33,6 +33,7 @@ Public Class Part007Tests
         Click("btnAO0")
         Assert.That(Rack.Read(1, "P0.G8.AO0"), [Is].EqualTo(5))
     End Sub
+
     <Test>
     Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
         Pick("cboSlot", 2)

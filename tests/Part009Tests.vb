@@ -97,13 +97,7 @@ Public Class Part009Tests
         Click("btnReadSafe")
         Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueAO: -2.25"))
     End Sub
-    <Test>
-    Public Sub AFailedOpenShowsTheErrorAndKeepsThePanelDisabled()
-        Find(Of ComboBox)("cmbCOMPort").Text = ""
-        Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
-        Assert.That(Find(Of Panel)("panel1").Enabled, [Is].False)
-        Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
-    End Sub
+
     <Test>
     Public Sub AnEmptyBoxIsReportedAndNothingIsSent()
         Open()

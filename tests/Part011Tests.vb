@@ -62,6 +62,7 @@ Public Class Part011Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+
     <Test, Timeout(5000)>
     Public Sub ReadAIOnASlotWithoutTheCardLeavesTheBoxes()
         Pick("cboSlot", 3)

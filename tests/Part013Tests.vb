@@ -96,6 +96,7 @@ Public Class Part013Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+
     <Test>
     Public Sub AnEmptyPresetIsReportedAndNotSent()
         Rack.Write(0, "ENC0", 7)

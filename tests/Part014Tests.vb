@@ -21,6 +21,7 @@ Public Class Part014Tests
         SetText("txtChannel", "33")
         Assert.That(ClickForMessage("btnReadDI"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+
     <Test>
     Public Sub ReadingBeforePickingASlotIsReported()
         Assert.That(ClickForMessage("btnReadDI"), Does.Contain(""""""))

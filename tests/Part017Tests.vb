@@ -53,8 +53,9 @@ Public Class Part017Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+
     <Test>
-    Public Sub AOWithNoNumberOrNoChannelWritesNothing()
+    Public Sub AOThatIsNoNumberIsReportedAndWritesNothing()
         Pick(2, 2, 1)
         SetText("txtAO", "")
         Click("btnAO")

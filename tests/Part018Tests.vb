@@ -56,6 +56,7 @@ Public Class Part018Tests
         SetText("txtChannel", "32")
         Assert.That(ClickForMessage("btnClearCnt"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
     End Sub
+
     <Test>
     Public Sub AFailedOpenShowsTheErrorAndLeavesThePortClosed()
         SetText("cmbPort", "COM3")
@@ -63,6 +64,7 @@ Public Class Part018Tests
         Assert.That(ClickForMessage("btnOpen"), [Is].EqualTo("OpenFailed" & vbLf & "Error Code: 0x5"))
         Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
     End Sub
+
     <Test>
     Public Sub AnEmptyBoxIsReportedAndNothingIsRead()
         Rack.Write(Remote, "CNT0", 42)

@@ -56,6 +56,7 @@ Public Class Part020Tests
         Assert.That(ClickForMessage("btnWrite"), [Is].EqualTo("InvalidChannel" & vbLf & "Error Code: 0x3"))
         Assert.That(Rack.Read(5, "DO"), [Is].EqualTo(&H3C))
     End Sub
+
     <Test>
     Public Sub AFailed8kReadShowsTheErrorAndNotThe87kValue()
         Rack.Write(1, "DI", &H1E1)
@@ -64,6 +65,7 @@ Public Class Part020Tests
         Assert.That(ClickForMessage("btnRead_MF"), [Is].EqualTo("InvalidSlot" & vbLf & "Error Code: 0x2"))
         Assert.That({Text("txtDIValue"), Text("txtDIValue2")}, [Is].EqualTo({"E1", ""}))
     End Sub
+
     <Test>
     Public Sub AnEmptyBoxIsReportedAndThatModuleIsLeftAlone()
         Find(Of ComboBox)("cmbSlot").Text = ""

@@ -42,6 +42,7 @@ Public Class Part024Tests
         Assert.That(ClickForMessage("btnWrite"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
         Assert.That(Rack.Read(6, "DO"), [Is].EqualTo(&H1234))
     End Sub
+
     <Test>
     Public Sub AnEmptySlotIsReportedAndNothingIsWritten()
         Find(Of ComboBox)("cmbSlot").Text = ""

@@ -56,6 +56,7 @@ Public Class Part025Tests
         Assert.That(Rack.Read(7, "SAVED_PWM_FREQ4"), [Is].EqualTo(1000))
         Assert.That(Rack.Read(7, "SAVED_PWM_DUTY4"), [Is].EqualTo(50))
     End Sub
+
     <Test>
     Public Sub ACheckBoxAfterReadKeepsTheChannelsReadAsRunning()
         Rack.Write(7, "PWM_START", 5)

@@ -113,6 +113,7 @@ Public Class Part026Tests
         Click("btnReadSafe")
         Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueDO(HEX): 1234"))
     End Sub
+
     <Test>
     Public Sub AnEmptyBoxIsReportedAndNothingIsSent()
         Open("8")

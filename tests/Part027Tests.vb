@@ -18,6 +18,7 @@ Public Class Part027Tests
         SetText("txtChannel", "33")
         Assert.That(ClickForMessage("btnRead"), [Is].EqualTo("Read data error"))
     End Sub
+
     <Test>
     Public Sub ReadingBeforePickingASlotIsReported()
         Assert.That(ClickForMessage("btnRead"), Does.Contain(""""""))

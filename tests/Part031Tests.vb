@@ -35,6 +35,7 @@ Public Class Part031Tests
         Assert.That(Rack.Read(1001, "AO1"), [Is].EqualTo(3.5))
         Assert.That(WriteAO("11"), [Is].EqualTo("Write data error"), "out of range")
     End Sub
+
     <Test>
     Public Sub AnEmptyValueIsReportedAndNothingIsWritten()
         Open("115200")

@@ -88,6 +88,7 @@ Public Class Part032Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+
     <Test>
     Public Sub ACountPastTheBufferIsRefusedAndStartAsksForTheConfiguration()
         Pick("cboSlot", 3)

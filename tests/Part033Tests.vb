@@ -75,6 +75,7 @@ Public Class Part033Tests
         Click("btnExit")
         Assert.That(Form.Visible, [Is].False)
     End Sub
+
     <Test>
     Public Sub StartBeforePickingASlotReadsNoSlot()
         Rack.Write(0, "DO", 2)

@@ -87,6 +87,8 @@ Public Class Form1
     End Sub
 
     Private Sub WriteAO(ByVal sender As Object, ByVal e As EventArgs) Handles btnAO0.Click, btnAO1.Click
+        ' As in timer1_Tick, nothing is sent while no slot is picked or Init failed.
+        If slotIndex = -1 Then Return
         Dim gain As Int16
         Dim txtArray As TextBox() = New TextBox(1) {}
         txtArray(0) = txtAO0
@@ -104,6 +106,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnWriteDO_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnWriteDO.Click
+        If slotIndex = -1 Then Return
         Try
             pac8026W.WriteDO(slotIndex, Convert.ToInt16(txtDOOut.Text))
         Catch ex As Exception
@@ -130,6 +133,7 @@ Public Class Form1
 
     Private Sub button1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles button1.Click
 
+        If slotIndex = -1 Then Return
         Dim gain As Int16 = cboAOGain.SelectedIndex
         Try
             pac8026W.WriteAO(slotIndex, 0, gain, Convert.ToSingle(txtAO0.Text))
@@ -140,6 +144,7 @@ Public Class Form1
 
     Private Sub button1_Click_1(ByVal sender As Object, ByVal e As EventArgs) Handles button2.Click
 
+        If slotIndex = -1 Then Return
         Dim gain As Int16 = cboAOGain.SelectedIndex
         Try
             pac8026W.WriteAO(slotIndex, 1, gain, Convert.ToSingle(txtAO1.Text))
