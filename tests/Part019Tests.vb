@@ -2,22 +2,16 @@ Imports NUnit.Framework
 
 <TestFixture>
 Public Class Part019Tests
-    Inherits FormHarness(Of _87k_ao_poweron_safe.Form1)
+    Inherits AOPowerOnSafeTests(Of _87k_ao_poweron_safe.Form1)
 
-    ' The form picks slot 4 on load.
-    Private Const Slot As Integer = 4
+    ' The form picks slot 4 on load, so nothing needs preparing.
+    Protected Overrides ReadOnly Property Slot As Integer
+        Get
+            Return 4
+        End Get
+    End Property
 
-    <Test>
-    Public Sub WriteReadAndClearAO()
-        SetText("txtCurrentCH", "1")
-        SetText("txtValue", "2.5")
-        Click("btnWrite")
-        Assert.That(Rack.Read(Slot, "AO1"), [Is].EqualTo(2.5))
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read AO: 2.5"))
-        Click("btnClear")
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read AO: 0"))
+    Protected Overrides Sub Prepare()
     End Sub
 
     <Test>
@@ -41,45 +35,5 @@ Public Class Part019Tests
         Assert.That(Text("txtbWTDTimeout"), [Is].EqualTo("30"))
         SetText("txtbWTDTimeout", "0")
         Assert.That(ClickForMessage("btnCfgWDT"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
-    End Sub
-
-    <Test>
-    Public Sub RefreshKeepsTheOutputsAndAfterATripResetArmsTheWatchdogAgain()
-        SetText("txtValue", "1.5")
-        Click("btnWriteSafe")
-        SetText("txtValue", "3")
-        Click("btnWrite")
-        SetText("txtbWTDTimeout", "5")
-        Click("btnCfgWDT")
-        Threading.Thread.Sleep(300)
-        Click("btnRefreshWDT")
-        Threading.Thread.Sleep(300)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read AO: 3"))
-        Threading.Thread.Sleep(700)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read AO: 1.5"))
-        Click("btnRestWDT")
-        Click("btnWrite")
-        Threading.Thread.Sleep(700)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read AO: 1.5"))
-    End Sub
-
-    <Test>
-    Public Sub WriteAndReadThePowerOnValue()
-        SetText("txtValue", "4.5")
-        Click("btnWritePower")
-        Click("btnReadPower")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read PowerOn ValueAO: 4.5"))
-        Assert.That(Rack.Read(Slot, "AO0"), [Is].EqualTo(0))
-    End Sub
-
-    <Test>
-    Public Sub WriteAndReadTheSafeValue()
-        SetText("txtValue", "-2.25")
-        Click("btnWriteSafe")
-        Click("btnReadSafe")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueAO: -2.25"))
     End Sub
 End Class

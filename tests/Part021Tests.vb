@@ -2,98 +2,23 @@ Imports NUnit.Framework
 
 <TestFixture>
 Public Class Part021Tests
-    Inherits FormHarness(Of _87k_do_poweron_safe.Form1)
+    Inherits DOPowerOnSafeTests(Of _87k_do_poweron_safe.Form1)
 
-    Private Sub PickSlot2(ByVal channels As String)
+    Protected Overrides ReadOnly Property Slot As Integer
+        Get
+            Return 2
+        End Get
+    End Property
+
+    Protected Overrides Sub Prepare(ByVal channels As String)
         Find(Of ComboBox)("cmbSlot").SelectedIndex = 1
         SetText("txtChannels", channels)
     End Sub
 
     <Test>
-    Public Sub WriteReadAndClearDO()
-        PickSlot2("8")
-        SetText("txtValue", "a5")
-        Click("btnWrite")
-        Assert.That(Rack.Read(2, "DO"), [Is].EqualTo(&HA5))
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): a5"))
-        Click("btnClear")
-        Click("btnRead_MF")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): 0"))
-        SetText("txtValue", "5a")
-        Click("btnWrite_MF")
-        Click("btnRead_MF")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): 5a"))
-        Click("btnClear_MF")
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): 0"))
-    End Sub
-
-    <Test>
     Public Sub AValueWiderThanTheChannelsShowsTheError()
-        PickSlot2("8")
+        Prepare("8")
         SetText("txtValue", "1ff")
         Assert.That(ClickForMessage("btnWriteSafe"), [Is].EqualTo("OutOfRange" & vbLf & "Error Code: 0x4"))
-    End Sub
-
-    <Test>
-    Public Sub ConfigureAndReadTheWatchdog()
-        PickSlot2("16")
-        SetText("txtbWTDTimeout", "30")
-        Click("btnCfgWDT")
-        SetText("txtbWTDTimeout", "")
-        Click("btnGetWDT")
-        Assert.That(Text("txtbWTDTimeout"), [Is].EqualTo("30"))
-    End Sub
-
-    <Test>
-    Public Sub RefreshKeepsTheOutputsAndAfterATripResetArmsTheWatchdogAgain()
-        PickSlot2("8")
-        SetText("txtValue", "0f")
-        Click("btnWriteSafe")
-        SetText("txtValue", "ff")
-        Click("btnWrite")
-        SetText("txtbWTDTimeout", "5")
-        Click("btnCfgWDT")
-        Threading.Thread.Sleep(300)
-        Click("btnRefreshWDT")
-        Threading.Thread.Sleep(300)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): ff"))
-        Threading.Thread.Sleep(700)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): f"))
-        Click("btnRestWDT")
-        Click("btnWrite")
-        Threading.Thread.Sleep(700)
-        Click("btnRead")
-        Assert.That(Text("txtRead"), [Is].EqualTo("ReadDO(HEX): f"))
-    End Sub
-
-    <Test>
-    Public Sub WriteAndReadThePowerOnValue()
-        PickSlot2("16")
-        SetText("txtValue", "c3")
-        Click("btnWritePower")
-        Click("btnReadPower_Mf")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read PowerOn ValueDO(HEX): c3"))
-        SetText("txtValue", "1234")
-        Click("btnWritePower_MF")
-        Click("btnReadPower")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read PowerOn ValueDO(HEX): 1234"))
-        Assert.That(Rack.Read(2, "DO"), [Is].EqualTo(0))
-    End Sub
-
-    <Test>
-    Public Sub WriteAndReadTheSafeValue()
-        PickSlot2("16")
-        SetText("txtValue", "c3")
-        Click("btnWriteSafe")
-        Click("btnReadSafe_MF")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueDO(HEX): c3"))
-        SetText("txtValue", "1234")
-        Click("btnWriteSafe_MF")
-        Click("btnReadSafe")
-        Assert.That(Text("txtRead"), [Is].EqualTo("Read Safe ValueDO(HEX): 1234"))
     End Sub
 End Class
