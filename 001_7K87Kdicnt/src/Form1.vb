@@ -125,12 +125,12 @@ Public Class Form1
         Dim data As UInteger = 0
         Dim address As Integer
         Dim channel As Integer
-        Dim int_channel As Integer
+        Dim counterChannel As Integer
 
         Try
             address = CInt(txtAddress.Text)
             channel = CInt(txtChannel.Text)
-            int_channel = CInt(txtDICNTChannel.Text)
+            counterChannel = CInt(txtDICNTChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -138,7 +138,7 @@ Public Class Form1
 
         ' The clear and counter calls take the counter channel before the read channel, unlike
         ' ReadDI, which takes only the read channel.
-        If PAC_IO.ClearDICNT(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel) = False Then
+        If PAC_IO.ClearDICNT(hPort, PAC_IO.PAC_REMOTE_IO(address), counterChannel, channel) = False Then
             Dim err As UInteger
             err = ErrHandling.GetLastError()
             MessageBox.Show(CType(err, ErrCode).ToString() & Chr(10) & "Error Code: 0x" & err.ToString("X"))
@@ -153,18 +153,18 @@ Public Class Form1
         Dim data As UInteger = 0
         Dim address As Integer
         Dim channel As Integer
-        Dim int_channel As Integer
+        Dim counterChannel As Integer
 
         Try
             address = CInt(txtAddress.Text)
             channel = CInt(txtChannel.Text)
-            int_channel = CInt(txtDICNTChannel.Text)
+            counterChannel = CInt(txtDICNTChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
-        If PAC_IO.ReadDICNT(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel, data) = False Then
+        If PAC_IO.ReadDICNT(hPort, PAC_IO.PAC_REMOTE_IO(address), counterChannel, channel, data) = False Then
             Dim err As UInteger
             err = ErrHandling.GetLastError()
             MessageBox.Show(CType(err, ErrCode).ToString() & Chr(10) & "Error Code: 0x" & err.ToString("X"))
@@ -178,18 +178,18 @@ Public Class Form1
         Dim data As UInteger = 0
         Dim address As Integer
         Dim channel As Integer
-        Dim int_channel As Integer
+        Dim counterChannel As Integer
 
         Try
             address = CInt(txtAddress.Text)
             channel = CInt(txtChannel.Text)
-            int_channel = CInt(txtDICNTChannel.Text)
+            counterChannel = CInt(txtDICNTChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
-        If PAC_IO.ClearDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel) = False Then
+        If PAC_IO.ClearDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), counterChannel, channel) = False Then
             Dim err As UInteger
             err = ErrHandling.GetLastError()
             MessageBox.Show(CType(err, ErrCode).ToString() & Chr(10) & "Error Code: 0x" & err.ToString("X"))
@@ -202,19 +202,19 @@ Public Class Form1
         Dim data As UInteger = 0
         Dim address As Integer
         Dim channel As Integer
-        Dim int_channel As Integer
+        Dim counterChannel As Integer
 
         Try
             address = CInt(txtAddress.Text)
             channel = CInt(txtChannel.Text)
-            int_channel = CInt(txtDICNTChannel.Text)
+            counterChannel = CInt(txtDICNTChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Sub
         End Try
 
 
-        If PAC_IO.ReadDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), int_channel, channel, data) = False Then
+        If PAC_IO.ReadDICNT_MF(hPort, PAC_IO.PAC_REMOTE_IO(address), counterChannel, channel, data) = False Then
             Dim err As UInteger
             err = ErrHandling.GetLastError()
             MessageBox.Show(CType(err, ErrCode).ToString() & Chr(10) & "Error Code: 0x" & err.ToString("X"))
