@@ -38,12 +38,12 @@ Public Class Form1
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To DO_MAX_TOTAL_CH - 1
             cbArr(i) = New CheckBox()
             AddHandler cbArr(i).CheckStateChanged, New EventHandler(AddressOf checkBox_CheckStateChanged)
             panel1.Controls.Add(cbArr(i))
         Next
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To DI_MAX_TOTAL_CH - 1
             lbArr(i) = New Label()
             panel1.Controls.Add(lbArr(i))
         Next
@@ -152,7 +152,7 @@ Public Class Form1
             ' x = 10 + 70 * (i Mod 8), so DO_05 is at x = 360. With at most 8 channels, i \ 8 is
             ' always 0, so every control stays on one row.
             cbArr(i).Location = New Point((startX + xGap * (i Mod 8)), startY + yGap * (i \ 8))
-            cbArr(i).Size = New Size(60, 20)
+            cbArr(i).Size = New Size(CHECKBOX_WIDTH, CHECKBOX_HEIGHT)
             cbArr(i).Text = "DO_" + i.ToString("00")
             cbArr(i).Visible = True
         Next
@@ -167,11 +167,11 @@ Public Class Form1
     Private Sub checkBox_CheckStateChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim value As UInt32 = 0
         Dim data As UInt32 = 1
-        For i As Integer = 0 To 7
+        For i As Integer = 0 To DO_MAX_TOTAL_CH - 1
             ' Hidden boxes are skipped even if checked. With DO_00 and DO_02 checked the value is
             ' 1 + 4 = 5.
             If cbArr(i).Visible AndAlso cbArr(i).Checked Then
-                value += (data << Integer.Parse(i.ToString()))
+                value += (data << i)
             End If
         Next
         textBox3.Text = value.ToString()
@@ -186,7 +186,7 @@ Public Class Form1
         Dim xGap As Integer = 70
         For i As Integer = 0 To channel - 1
             lbArr(i).Location = New Point((startX + xGap * (i Mod 8)), startY + yGap * (i \ 8))
-            lbArr(i).Size = New Size(60, 20)
+            lbArr(i).Size = New Size(LABEL_WIDTH, LABEL_HEIGHT)
             lbArr(i).Text = "DI_" + i.ToString("00")
             lbArr(i).Visible = True
         Next
@@ -199,7 +199,7 @@ Public Class Form1
     Private Sub panel1_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles panel1.Paint
         Dim bRed, bBlack, bBlue, bGreen As System.Drawing.Brush
         Dim bCurrentColor As System.Drawing.Brush
-        Dim startX, startY, DOyGap, DIyGap, yGap, DOstartY, DIStartY As Integer
+        Dim startX, startY, DIshapeYGap, DILshapeXGap, yGap, DOstartY, DOLshapeXGap As Integer
         Dim xGap As Integer
         Dim pRectangle As System.Drawing.Pen
         Dim DIChannel, DOChannel As Integer
@@ -207,10 +207,10 @@ Public Class Form1
         startY = 10
         xGap = 70
         yGap = 152
-        DOyGap = 65
-        DIyGap = 33
+        DIshapeYGap = 65
+        DILshapeXGap = 33
         DOstartY = 152
-        DIStartY = 33
+        DOLshapeXGap = 33
         DIChannel = Integer.Parse(cbbDICh.Items(cbbDICh.SelectedIndex).ToString())
         DOChannel = Integer.Parse(cbbDOCh.Items(cbbDOCh.SelectedIndex).ToString())
         pRectangle = New System.Drawing.Pen(Color.Black)
@@ -232,7 +232,7 @@ Public Class Form1
                 bCurrentColor = bBlack
             End If
 
-            e.Graphics.FillEllipse(bCurrentColor, startX + xGap * (i Mod 8), startY + yGap * (i \ 8), 60, 60)
+            e.Graphics.FillEllipse(bCurrentColor, startX + xGap * (i Mod 8), startY + yGap * (i \ 8), DIAMETER, DIAMETER)
 
             If XPacNET.XPac.pac_GetBit(Integer.Parse(DILowLatchValue.ToString()), i) Then
                 bCurrentColor = bGreen
@@ -242,14 +242,14 @@ Public Class Form1
             ' The L glyph sits 33 px right of the circle's left edge and is 3 * 9 = 27 px wide, so
             ' it ends at 60 px, flush with the circle's right edge. The H glyph starts at the left
             ' edge.
-            printShape(e, bCurrentColor, startX + DIyGap + xGap * (i Mod 8), startY + DOyGap + yGap * (i \ 8), LENGTH_CUBE_HL_DIVIDED_3, Lshape)
+            printShape(e, bCurrentColor, startX + DILshapeXGap + xGap * (i Mod 8), startY + DIshapeYGap + yGap * (i \ 8), LENGTH_CUBE_HL_DIVIDED_3, Lshape)
 
             If XPacNET.XPac.pac_GetBit(Integer.Parse(DIHighLatchValue.ToString()), i) Then
                 bCurrentColor = bBlue
             Else
                 bCurrentColor = bBlack
             End If
-            printShape(e, bCurrentColor, startX + xGap * (i Mod 8), startY + DOyGap + yGap * (i \ 8), LENGTH_CUBE_HL_DIVIDED_3, Hshape)
+            printShape(e, bCurrentColor, startX + xGap * (i Mod 8), startY + DIshapeYGap + yGap * (i \ 8), LENGTH_CUBE_HL_DIVIDED_3, Hshape)
         Next
 
         'DO
@@ -259,7 +259,7 @@ Public Class Form1
             Else
                 bCurrentColor = bBlack
             End If
-            printShape(e, bCurrentColor, startX + DIStartY + xGap * (j Mod 8), startY + DOstartY + yGap * (j \ 8), LENGTH_CUBE_HL_DIVIDED_3, Lshape)
+            printShape(e, bCurrentColor, startX + DOLshapeXGap + xGap * (j Mod 8), startY + DOstartY + yGap * (j \ 8), LENGTH_CUBE_HL_DIVIDED_3, Lshape)
 
             If XPacNET.XPac.pac_GetBit(Integer.Parse(DOHighLatchValue.ToString()), j) Then
                 bCurrentColor = bBlue
@@ -297,10 +297,10 @@ Public Class Form1
                 MessageBox.Show(ex.Message)
                 Return
             End Try
-            For i As Integer = 0 To 7
+            For i As Integer = 0 To DO_MAX_TOTAL_CH - 1
                 ' Setting Checked fires checkBox_CheckStateChanged, which rebuilds textBox3 from
                 ' the visible boxes only. With 4 DO channels, typing 255 becomes 15.
-                If (CType(1, UInt32) = (CType(1, UInt32) And CType((data >> i), UInt32))) Then
+                If (CType(1, UInt32) = (CType(1, UInt32) And (data >> i))) Then
                     cbArr(i).Checked = True
                 Else
                     cbArr(i).Checked = False
