@@ -54,7 +54,7 @@ Public Class Form1
 
     Private Sub ConfigPWMSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPWM7.Click, btnPWM6.Click, btnPWM5.Click, btnPWM4.Click, btnPWM3.Click, btnPWM2.Click, btnPWM1.Click, btnPWM0.Click
         Dim id As Short = 0
-        Dim hz(7) As TextBox, txtHZ(7) As TextBox, cbMode(7) As ComboBox
+        Dim hz(7) As TextBox, duty(7) As TextBox, cbMode(7) As ComboBox
         Dim cntText(7) As TextBox
 
         hz(0) = Me.txtHz0
@@ -66,14 +66,14 @@ Public Class Form1
         hz(6) = Me.txtHz6
         hz(7) = Me.txtHz7
 
-        txtHZ(0) = Me.txtDuty0
-        txtHZ(1) = Me.txtDuty1
-        txtHZ(2) = Me.txtDuty2
-        txtHZ(3) = Me.txtDuty3
-        txtHZ(4) = Me.txtDuty4
-        txtHZ(5) = Me.txtDuty5
-        txtHZ(6) = Me.txtDuty6
-        txtHZ(7) = Me.txtDuty7
+        duty(0) = Me.txtDuty0
+        duty(1) = Me.txtDuty1
+        duty(2) = Me.txtDuty2
+        duty(3) = Me.txtDuty3
+        duty(4) = Me.txtDuty4
+        duty(5) = Me.txtDuty5
+        duty(6) = Me.txtDuty6
+        duty(7) = Me.txtDuty7
 
         cbMode(0) = Me.cboMode0
         cbMode(1) = Me.cboMode1
@@ -109,7 +109,7 @@ Public Class Form1
 
                 ' Each of these three results overwrites the last and none is checked. The read-back
                 ' below shows what the module actually holds.
-                bRet = PWM.SetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToSingle(txtHZ(id).Text))
+                bRet = PWM.SetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToSingle(duty(id).Text))
                 bRet = PWM.SetPWMPulseCount(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, System.Convert.ToInt32(cntText(id).Text))
                 bRet = PWM.SetPWMMode(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), id, CShort(cbMode(id).SelectedIndex))
 
@@ -121,7 +121,7 @@ Public Class Form1
 
     End Sub
     Private Sub GetPWMConfig(ByVal chIndex As Short)
-        Dim hz(7) As TextBox, txtHZ(7) As TextBox, cbMode(7) As ComboBox
+        Dim hz(7) As TextBox, duty(7) As TextBox, cbMode(7) As ComboBox
         Dim cntText(7) As TextBox
         hz(0) = Me.txtHz0
         hz(1) = Me.txtHz1
@@ -132,14 +132,14 @@ Public Class Form1
         hz(6) = Me.txtHz6
         hz(7) = Me.txtHz7
 
-        txtHZ(0) = Me.txtDuty0
-        txtHZ(1) = Me.txtDuty1
-        txtHZ(2) = Me.txtDuty2
-        txtHZ(3) = Me.txtDuty3
-        txtHZ(4) = Me.txtDuty4
-        txtHZ(5) = Me.txtDuty5
-        txtHZ(6) = Me.txtDuty6
-        txtHZ(7) = Me.txtDuty7
+        duty(0) = Me.txtDuty0
+        duty(1) = Me.txtDuty1
+        duty(2) = Me.txtDuty2
+        duty(3) = Me.txtDuty3
+        duty(4) = Me.txtDuty4
+        duty(5) = Me.txtDuty5
+        duty(6) = Me.txtDuty6
+        duty(7) = Me.txtDuty7
 
         cbMode(0) = Me.cboMode0
         cbMode(1) = Me.cboMode1
@@ -172,10 +172,10 @@ Public Class Form1
             hz(chIndex).Text = pwmValue.ToString
         End If
 
-        Dim bpValue As Single = 0
-        bRet = PWM.GetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), chIndex, bpValue)
+        Dim dutyValue As Single = 0
+        bRet = PWM.GetPWMDuty(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), chIndex, dutyValue)
         ' Example: 50 shows as "50.0" and 7.5 as "07.5".
-        txtHZ(chIndex).Text = String.Format("{0:00.0}", bpValue)
+        duty(chIndex).Text = String.Format("{0:00.0}", dutyValue)
 
         Dim cntINT As Integer = 0
         bRet = PWM.GetPWMPulseCount(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), chIndex, cntINT)
@@ -269,7 +269,7 @@ Public Class Form1
 
         Dim bRet As Boolean = False
         Try
-            bRet = PWM.GetPWMDIOStatus(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), diStatus, pwmActivated)
+            bRet = PWM.GetPWMDIOStatus(hPort, PAC_IO.PAC_REMOTE_IO(Convert.ToInt16(txtAddress.Text)), pwmActivated, diStatus)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Exit Sub
@@ -280,7 +280,7 @@ Public Class Form1
         Else
             Dim i As Integer = 0
             For i = 0 To 7
-                If diStatus(i) = 1 Then
+                If pwmActivated(i) = 1 Then
                     pwmIndi(i).Text = "ON"
                     pwmIndi(i).BackColor = Color.Red
                     ' Clearing the flag around each assignment keeps EnablePWM from sending a
@@ -301,7 +301,7 @@ Public Class Form1
                 End If
 
 
-                If pwmActivated(i) = 1 Then
+                If diStatus(i) = 1 Then
                     indi(i).Text = "ON"
                     indi(i).BackColor = Color.Green
                 Else
