@@ -28,15 +28,15 @@ Public Class Form1
         Dim di As UInt16 = 0
         Dim diArray(7) As Short
 
-        Dim dioff(7) As Label
-        dioff(0) = lbDI0
-        dioff(1) = lbDI1
-        dioff(2) = lbDI2
-        dioff(3) = lbDI3
-        dioff(4) = lbDI4
-        dioff(5) = lbDI5
-        dioff(6) = lbDI6
-        dioff(7) = lbDI7
+        Dim lbDI(7) As Label
+        lbDI(0) = lbDI0
+        lbDI(1) = lbDI1
+        lbDI(2) = lbDI2
+        lbDI(3) = lbDI3
+        lbDI(4) = lbDI4
+        lbDI(5) = lbDI5
+        lbDI(6) = lbDI6
+        lbDI(7) = lbDI7
 
         Dim pwm(7) As Label
         pwm(0) = pwm0
@@ -51,7 +51,7 @@ Public Class Form1
         di = 0
         Dim pwmActive As Integer = 0
 
-        Dim pwmDI(7) As Integer
+        Dim pwmState(7) As Integer
 
         Dim i As Integer = 0
 
@@ -64,21 +64,21 @@ Public Class Form1
         '   read DI
         GetDI(slotIndex, di, diArray)
         '   read Pulse active state
-        GetPWMActiveState(slotIndex, pwmActive, pwmDI)
+        GetPWMActiveState(slotIndex, pwmActive, pwmState)
 
         i = 0
         '   PWM active state, 0: stop, 1, running
         For i = 0 To 7
             ' Any value other than 1 is shown as OFF.
-            If pwmDI(i) = 1 Then
+            If pwmState(i) = 1 Then
                 pwm(i).Text = "ON"
             Else
                 pwm(i).Text = "OFF"
             End If
             If diArray(i) = 1 Then
-                dioff(i).Text = "ON"
+                lbDI(i).Text = "ON"
             Else
-                dioff(i).Text = "OFF"
+                lbDI(i).Text = "OFF"
             End If
         Next
     End Sub
@@ -249,8 +249,8 @@ Public Class Form1
         Dim Hz As UInt32
         Dim Duty As UInt16
         Dim index As Short
-        Dim valueL As UInt32 = 0
-        Dim valueH As UInt16 = 0
+        Dim realHz As UInt32 = 0
+        Dim realDuty As UInt16 = 0
 
         index = Short.Parse(DirectCast(sender, Button).Tag.ToString())
         ' CUInt and CUShort round a read-back such as "1000.5" to a whole number. Text that is not
@@ -266,11 +266,11 @@ Public Class Form1
         SetPWMDuty(slotIndex, index, Hz, Duty)
 
         '   Read back values that because the resolution of PWM has limited. 
-        GetRealPWMDuty_Deci(slotIndex, index, valueL, valueH)
+        GetRealPWMDuty_Deci(slotIndex, index, realHz, realDuty)
         ' GetRealPWMDuty_Deci returns tenths. VB's "/" on integers gives a Double, so a readback
         ' of 10005 shows as 1000.5 and 505 shows as 50.5.
-        HzBox(index).Text = (valueL / 10).ToString()
-        DutyBox(index).Text = (valueH / 10).ToString()
+        HzBox(index).Text = (realHz / 10).ToString()
+        DutyBox(index).Text = (realDuty / 10).ToString()
     End Sub
 
     Private Sub Enable_SyncChannel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckSync0.Click, ckSync1.Click, ckSync2.Click, ckSync3.Click, _
