@@ -143,11 +143,11 @@ Public Class Form1
 
     Private Sub btnGetWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetWDT.Click
         If Not GetTxtValue() Then Exit Sub
-        Dim Timeout As Integer = 0
+        Dim Status As Integer = 0
         Dim TimeoutValue As Integer = 0
-        Dim TDT As Short = 0
+        Dim Enable As Short = 0
         Dim ret As Boolean
-        ret = PAC_IO.GetModuleWDTConfig(hPort, iAddress, TDT, TimeoutValue, Timeout)
+        ret = PAC_IO.GetModuleWDTConfig(hPort, iAddress, Enable, TimeoutValue, Status)
         If ret = False Then
             Dim lastError As UInteger = ErrHandling.GetLastError()
             MessageBox.Show((CType(lastError, ErrCode)).ToString + vbLf + "Error Code: " + "0x" + lastError.ToString("X"))
