@@ -27,22 +27,22 @@ Public Class Part010Tests
         Rack.Write(1, "CNT0", 5)
         Rack.Write(1, "CNT7", 9)
         Pick("cboSlotIndex", 1)
-        Pick("cboRange", 4)
+        Pick("cboMode", 4)
         Assert.That({Rack.Read(1, "MODE0"), Rack.Read(1, "MODE7"), Rack.Read(1, "CNT0"), Rack.Read(1, "CNT7")}, [Is].EqualTo({4, 4, 0, 0}))
     End Sub
 
     <Test>
     Public Sub ReadPollsEachChannelAsTheModeReadsIt()
         Pick("cboSlotIndex", 1)
-        Pick("cboRange", 1)
+        Pick("cboMode", 1)
         Click("btnRead")
         Rack.Write(1, "CNT0", -5)
         Rack.Write(1, "CNT7", 4294967296.0 + 3)
         Assert.That(WaitFor(Function() Text("txtCH00") = "-5" AndAlso Text("txtCH07") = "3" AndAlso Text("txtOv7") = "1"))
-        Pick("cboRange", 3)
+        Pick("cboMode", 3)
         Rack.Write(1, "CNT2", 2 * 4294967296.0 + 9)
         Assert.That(WaitFor(Function() Text("txtCH02") = "9" AndAlso Text("txtOv2") = "2"))
-        Pick("cboRange", 2)
+        Pick("cboMode", 2)
         Rack.Write(1, "FREQ4", 1234)
         Assert.That(WaitFor(Function() Text("txtCH04") = "1234" AndAlso Text("txtOv4") = "-none-"))
     End Sub

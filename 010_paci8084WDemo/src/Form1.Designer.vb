@@ -36,7 +36,7 @@ Partial Class Form1
         Me.label6 = New System.Windows.Forms.Label
         Me.txtLibVer = New System.Windows.Forms.TextBox
         Me.label4 = New System.Windows.Forms.Label
-        Me.cboRange = New System.Windows.Forms.ComboBox
+        Me.cboMode = New System.Windows.Forms.ComboBox
         Me.cboSlotIndex = New System.Windows.Forms.ComboBox
         Me.btnExit = New System.Windows.Forms.Button
         Me.btnRead = New System.Windows.Forms.Button
@@ -184,12 +184,12 @@ Partial Class Form1
         Me.label4.Size = New System.Drawing.Size(100, 24)
         Me.label4.Text = "Library Version"
         '
-        'cboRange
+        'cboMode
         '
-        Me.cboRange.Location = New System.Drawing.Point(130, 36)
-        Me.cboRange.Name = "cboRange"
-        Me.cboRange.Size = New System.Drawing.Size(150, 23)
-        Me.cboRange.TabIndex = 150
+        Me.cboMode.Location = New System.Drawing.Point(130, 36)
+        Me.cboMode.Name = "cboMode"
+        Me.cboMode.Size = New System.Drawing.Size(150, 23)
+        Me.cboMode.TabIndex = 150
         '
         'cboSlotIndex
         '
@@ -366,7 +366,7 @@ Partial Class Form1
         Me.Controls.Add(Me.label6)
         Me.Controls.Add(Me.txtLibVer)
         Me.Controls.Add(Me.label4)
-        Me.Controls.Add(Me.cboRange)
+        Me.Controls.Add(Me.cboMode)
         Me.Controls.Add(Me.cboSlotIndex)
         Me.Controls.Add(Me.btnExit)
         Me.Controls.Add(Me.btnRead)
@@ -410,7 +410,7 @@ Partial Class Form1
     Private WithEvents label6 As System.Windows.Forms.Label
     Private WithEvents txtLibVer As System.Windows.Forms.TextBox
     Private WithEvents label4 As System.Windows.Forms.Label
-    Private WithEvents cboRange As System.Windows.Forms.ComboBox
+    Private WithEvents cboMode As System.Windows.Forms.ComboBox
     Private WithEvents cboSlotIndex As System.Windows.Forms.ComboBox
     Private WithEvents btnExit As System.Windows.Forms.Button
     Private WithEvents btnRead As System.Windows.Forms.Button

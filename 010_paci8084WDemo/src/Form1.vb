@@ -29,7 +29,7 @@ Public Class Form1
 
         ' Insert operation mode into combo box control
         For i = 0 To 4
-            cboRange.Items.Add(typeStr(i))
+            cboMode.Items.Add(typeStr(i))
         Next
 
         ' Insert every slot index into combo box control
@@ -79,7 +79,7 @@ Public Class Form1
         Application.Exit()
     End Sub
 
-    Private Sub cboRange_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboRange.SelectedIndexChanged
+    Private Sub cboMode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboMode.SelectedIndexChanged
         Dim i As Integer, typeVal As Integer
 
         If slotIndex = -1 Then
@@ -87,7 +87,7 @@ Public Class Form1
             Return
         End If
 
-        typeVal = cboRange.SelectedIndex
+        typeVal = cboMode.SelectedIndex
 
         For i = 0 To 7
             ' The combo index is passed to the card as the mode number, so reordering typeStr
@@ -102,7 +102,7 @@ Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim i As Integer, typeVal As Short, frqVal As UInt32, cntVal As UInt16, ovfVal As Short
 
-        Dim u32Val As Int32
+        Dim i32Val As Int32
 
         ' Box i must belong to channel i, since the loop index is also the channel number.
         Dim boxCh() As TextBox = New TextBox(7) {txtCH00, txtCH01, txtCH02, txtCH03, txtCH04, txtCH05, txtCH06, txtCH07}
@@ -112,7 +112,7 @@ Public Class Form1
         ' initialze some variables
         frqVal = 0
         cntVal = 0
-        u32Val = 0
+        i32Val = 0
         ovfVal = 0
 
         ' If device has not assigned , return !!
@@ -121,7 +121,7 @@ Public Class Form1
         End If
 
         ' Get current mode
-        typeVal = CShort(cboRange.SelectedIndex)
+        typeVal = CShort(cboMode.SelectedIndex)
 
         ' According as current mode to read counter value
         For i = 0 To 7
@@ -131,14 +131,14 @@ Public Class Form1
             Select Case typeVal
                 ' Read counter value at Pulse/Dir Mode
                 Case 0
-                    ReadPulseDir(slotIndex, i, u32Val, ovfVal)
-                    boxCh(i).Text = u32Val.ToString
+                    ReadPulseDir(slotIndex, i, i32Val, ovfVal)
+                    boxCh(i).Text = i32Val.ToString
                     boxOv(i).Text = ovfVal.ToString
 
                     ' Read counter value at Up/Down Mode
                 Case 1
-                    ReadUpDown(slotIndex, i, u32Val, ovfVal)
-                    boxCh(i).Text = u32Val.ToString
+                    ReadUpDown(slotIndex, i, i32Val, ovfVal)
+                    boxCh(i).Text = i32Val.ToString
                     boxOv(i).Text = ovfVal.ToString
 
                     ' Read counter value at Frequency Mode
@@ -157,8 +157,8 @@ Public Class Form1
 
                     ' Read counter value at A/B Phase Mode
                 Case 4
-                    ReadABPhase(slotIndex, i, u32Val, ovfVal)
-                    boxCh(i).Text = u32Val.ToString
+                    ReadABPhase(slotIndex, i, i32Val, ovfVal)
+                    boxCh(i).Text = i32Val.ToString
                     boxOv(i).Text = ovfVal.ToString
 
             End Select
