@@ -47,7 +47,7 @@ Public Class Form1
     Private Sub btnAI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAI.Click
         Dim counter() As Short
         Dim i As Integer
-        Dim classV As Single = 0
+        Dim aiFloat As Single = 0
         Dim aiHex() As Short
         Dim aiCh As Short
         Dim ret As Short = -1
@@ -155,8 +155,8 @@ Public Class Form1
 
             If ret = 1 Then
                 For i = 0 To chNum - 1 Step 1
-                    pac8172WNet.pac8172W.AIHexToFloat(aiHex(i), userRange(i), bitMode, classV)
-                    txt(i).Text = classV.ToString
+                    pac8172WNet.pac8172W.AIHexToFloat(aiHex(i), userRange(i), bitMode, aiFloat)
+                    txt(i).Text = aiFloat.ToString
                 Next
                 Exit While
             End If
@@ -168,7 +168,7 @@ Public Class Form1
         Dim userRange(15) As Integer
         Dim i As Short
         Dim chIndex As Short
-        Dim classV(15) As Single
+        Dim aiFloat(15) As Single
         Dim c As Single = 0
         Dim ret As Short
         Dim txt(15) As TextBox
@@ -242,7 +242,7 @@ Public Class Form1
         Dim chIndex As Short
         Dim userRange(15) As Short
         Dim i As Short
-        Dim classV(15) As Single
+        Dim aiFloat(15) As Single
         Dim ret As Short
         Dim txt(15) As TextBox
         Dim cbo(15) As ComboBox
@@ -303,12 +303,12 @@ Public Class Form1
 
         ' Unlike the other two reads, a return of 0 counts as failure here, and then no box is
         ' updated.
-        ret = pac8172WNet.pac8172W.ReadAI_All(slotIndex, port, group, bitMode, jumper, userRange, classV)
+        ret = pac8172WNet.pac8172W.ReadAI_All(slotIndex, port, group, bitMode, jumper, userRange, aiFloat)
         If ret > 0 Then
             chIndex = 0
             For i = 0 To CShort(chNum - 1) Step 1
                 chIndex = i
-                txt(chIndex).Text = classV(chIndex).ToString
+                txt(chIndex).Text = aiFloat(chIndex).ToString
             Next
         End If
     End Sub
