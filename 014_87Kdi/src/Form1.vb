@@ -33,7 +33,7 @@ Public Class Form1
         If Not bRtn Then
             Dim lastError As UInteger = PACNET.ErrHandling.GetLastError
             ' A code not defined in ErrCode shows as its number in place of a name.
-            MessageBox.Show(CType(lastError, PACNET.ErrCode).ToString + vbLf + "Error Code: 0x" + (lastError).ToString("X"))
+            MessageBox.Show(CType(lastError, PACNET.ErrCode).ToString + vbLf + "Error Code: 0x" + lastError.ToString("X"))
             Return
         End If
 
@@ -64,7 +64,7 @@ Public Class Form1
 
         If Not bRtn Then
             Dim lastError As UInteger = PACNET.ErrHandling.GetLastError
-            MessageBox.Show(CType(lastError, PACNET.ErrCode).ToString + vbLf + "Error Code: 0x" + (lastError).ToString("X"))
+            MessageBox.Show(CType(lastError, PACNET.ErrCode).ToString + vbLf + "Error Code: 0x" + lastError.ToString("X"))
             Return
         End If
 
