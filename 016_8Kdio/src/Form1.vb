@@ -7,9 +7,9 @@ Public Class Form1
         Dim DOChannel As Integer = txtDOChannel.Text        
         ' Parsed as base 16, so "FF" writes 255; empty or non-hex text throws before any write.
         Dim DoValue As UInt32 = Convert.ToUInt32(txtDOValue.Text, 16)        
-        Dim errorCode As Boolean = pac_WriteDO(0, slot, DOChannel, DoValue)
+        Dim ret As Boolean = pac_WriteDO(0, slot, DOChannel, DoValue)
 
-        If (Not errorCode) Then
+        If (Not ret) Then
             MessageBox.Show("Write Do Error")
         End If
     End Sub
@@ -19,9 +19,9 @@ Public Class Form1
         Dim slot As Integer = cmbSlot.Text
         Dim DOChannel As Integer = txtDOChannel.Text
 
-        Dim Errorcode As Boolean = pac_WriteDO(0, slot, DOChannel, 0)
+        Dim ret As Boolean = pac_WriteDO(0, slot, DOChannel, 0)
 
-        If (Not Errorcode) Then
+        If (Not ret) Then
             MessageBox.Show("Clear Do data Error")
         End If
         ' Reset to "0" even when the clear failed.
@@ -36,9 +36,9 @@ Public Class Form1
 
         Dim DIValue, DOValue As UInt32 
 
-        Dim errorCode As Boolean = pac_ReadDIO(0, slot, DIChannel, DOChannel, DIValue, DoValue)
+        Dim ret As Boolean = pac_ReadDIO(0, slot, DIChannel, DOChannel, DIValue, DOValue)
 
-        If (Not errorCode) Then
+        If (Not ret) Then
             MessageBox.Show("read data error")
         Else
             ' "X" adds no padding, so 10 shows as "A".
