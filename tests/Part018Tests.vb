@@ -17,7 +17,7 @@ Public Class Part018Tests
         OpenPort()
         Click("button3")
         Assert.That(ClickForMessage("btnReadCnt"), [Is].Null)
-        Assert.That(Text("txtDiValue"), [Is].EqualTo("42"))
+        Assert.That(Text("txtCntValue"), [Is].EqualTo("42"))
         Click("btnClose")
         Assert.That(Find(Of Button)("btnOpen").Enabled, [Is].True)
         Assert.That(ClickForMessage("btnReadCnt"), [Is].EqualTo("InvalidHandle" & vbLf & "Error Code: 0x1"))
@@ -29,7 +29,7 @@ Public Class Part018Tests
         OpenPort()
         SetText("txtChannel", "2")
         Click("btnReadCnt")
-        Assert.That(Text("txtDiValue"), [Is].EqualTo("65540"))
+        Assert.That(Text("txtCntValue"), [Is].EqualTo("65540"))
     End Sub
 
     <Test>
@@ -38,7 +38,7 @@ Public Class Part018Tests
         OpenPort()
         Assert.That(ClickForMessage("btnClearCnt"), [Is].EqualTo("Clear Success"))
         Click("btnReadCnt")
-        Assert.That(Text("txtDiValue"), [Is].EqualTo("0"))
+        Assert.That(Text("txtCntValue"), [Is].EqualTo("0"))
     End Sub
 
     <Test>
@@ -47,7 +47,7 @@ Public Class Part018Tests
         OpenPort()
         SetText("txtChannel", "1")
         Click("button3")
-        Assert.That(Text("txtDiValue"), [Is].EqualTo("3"))
+        Assert.That(Text("txtCntValue"), [Is].EqualTo("3"))
     End Sub
 
     <Test>

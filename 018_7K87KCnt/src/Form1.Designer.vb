@@ -24,7 +24,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.button3 = New System.Windows.Forms.Button
-        Me.txtDiValue = New System.Windows.Forms.TextBox
+        Me.txtCntValue = New System.Windows.Forms.TextBox
         Me.btnClearCnt = New System.Windows.Forms.Button
         Me.btnReadCnt = New System.Windows.Forms.Button
         Me.Label9 = New System.Windows.Forms.Label
@@ -51,7 +51,7 @@ Partial Class Form1
         '
         Me.Panel2.BackColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.Panel2.Controls.Add(Me.button3)
-        Me.Panel2.Controls.Add(Me.txtDiValue)
+        Me.Panel2.Controls.Add(Me.txtCntValue)
         Me.Panel2.Controls.Add(Me.btnClearCnt)
         Me.Panel2.Controls.Add(Me.btnReadCnt)
         Me.Panel2.Controls.Add(Me.Label9)
@@ -73,14 +73,14 @@ Partial Class Form1
         Me.button3.TabIndex = 27
         Me.button3.Text = "Read Count Overflow"
         '
-        'txtDiValue
+        'txtCntValue
         '
-        Me.txtDiValue.Font = New System.Drawing.Font("Tahoma", 16.0!)
-        Me.txtDiValue.Location = New System.Drawing.Point(179, 144)
-        Me.txtDiValue.Name = "txtDiValue"
-        Me.txtDiValue.Size = New System.Drawing.Size(85, 33)
-        Me.txtDiValue.TabIndex = 24
-        Me.txtDiValue.Text = "0"
+        Me.txtCntValue.Font = New System.Drawing.Font("Tahoma", 16.0!)
+        Me.txtCntValue.Location = New System.Drawing.Point(179, 144)
+        Me.txtCntValue.Name = "txtCntValue"
+        Me.txtCntValue.Size = New System.Drawing.Size(85, 33)
+        Me.txtCntValue.TabIndex = 24
+        Me.txtCntValue.Text = "0"
         '
         'btnClearCnt
         '
@@ -271,7 +271,7 @@ Partial Class Form1
     End Sub
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Private WithEvents button3 As System.Windows.Forms.Button
-    Private WithEvents txtDiValue As System.Windows.Forms.TextBox
+    Private WithEvents txtCntValue As System.Windows.Forms.TextBox
     Private WithEvents btnClearCnt As System.Windows.Forms.Button
     Private WithEvents btnReadCnt As System.Windows.Forms.Button
     Private WithEvents Label9 As System.Windows.Forms.Label

@@ -27,19 +27,19 @@ Partial Public Class Form1
 	End Sub
 	
 	Private Sub LoadComPort()
-		Dim i As String
+		Dim portName As String
 		Dim PortNames As String()
         
 		PortNames = SerialPort.GetPortNames()
 		' Names sort as text, so COM10 lands before COM2.
 		Array.Sort(PortNames)
         	
-		For Each i In PortNames
+		For Each portName In PortNames
 			' COM1 is never offered in the list, even when the machine has it.
-			If i <> "COM1"
-				cmbPort.Items.Add(i)
+			If portName <> "COM1"
+				cmbPort.Items.Add(portName)
 			End If
-		Next i
+		Next portName
 		
 		' With no ports listed, nothing is selected and cmbPort.Text stays empty.
 		If cmbPort.Items.Count > 0 Then
@@ -97,7 +97,7 @@ Partial Public Class Form1
 			Exit Sub
 		End If
 		
-		txtDiValue.Text = Convert.ToString(uCount)
+		txtCntValue.Text = Convert.ToString(uCount)
 	End Sub
 	
 	Private Sub btnClearCnt_Click(sender As Object, e As EventArgs) Handles btnClearCnt.Click
@@ -132,7 +132,7 @@ Partial Public Class Form1
 	
 	Private Sub button3_Click(sender As Object, e As EventArgs) Handles button3.Click
 		Dim bRet As Boolean
-		Dim uCount As Integer = 0
+		Dim iOverflow As Integer = 0
 		Dim uErr As UInteger
 		Dim i16Addr As Integer
         
@@ -142,7 +142,7 @@ Partial Public Class Form1
 			bRet = PAC_IO.ReadCNTOverflow(hPort, _
 			                      PAC_IO.PAC_REMOTE_IO(i16Addr), _
 			                      Convert.ToInt16(txtChannel.Text), _
-			                      uCount)
+			                      iOverflow)
 		Catch ex As Exception
 			MessageBox.Show(ex.Message)
 			Exit Sub
@@ -155,7 +155,7 @@ Partial Public Class Form1
 			                "Error Code: 0x" + _
 			                uErr.ToString("X"))	
 		Else
-			txtDiValue.Text = Convert.ToString(uCount)
+			txtCntValue.Text = Convert.ToString(iOverflow)
 		End If
 	End Sub
 
