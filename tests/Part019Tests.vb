@@ -26,7 +26,7 @@ Public Class Part019Tests
 
     <Test>
     Public Sub ConfigureAndReadTheWatchdog()
-        Find(Of ComboBox)("cmbDOSlot").SelectedIndex = 1
+        Find(Of ComboBox)("cmbSlot").SelectedIndex = 1
         SetText("txtbWTDTimeout", "30")
         Click("btnCfgWDT")
         Assert.That(Rack.Read(2, "WDT_ENABLE"), [Is].EqualTo(1))

@@ -40,7 +40,7 @@ Partial Class Form1
         Me.btnWrite = New System.Windows.Forms.Button
         Me.txtValue = New System.Windows.Forms.TextBox
         Me.txtTotalCH = New System.Windows.Forms.TextBox
-        Me.cmbDOSlot = New System.Windows.Forms.ComboBox
+        Me.cmbSlot = New System.Windows.Forms.ComboBox
         Me.label3 = New System.Windows.Forms.Label
         Me.label2 = New System.Windows.Forms.Label
         Me.label1 = New System.Windows.Forms.Label
@@ -190,13 +190,13 @@ Partial Class Form1
         Me.txtTotalCH.TabIndex = 109
         Me.txtTotalCH.Text = "4"
         '
-        'cmbDOSlot
+        'cmbSlot
         '
-        Me.cmbDOSlot.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7"})
-        Me.cmbDOSlot.Location = New System.Drawing.Point(140, 17)
-        Me.cmbDOSlot.Name = "cmbDOSlot"
-        Me.cmbDOSlot.Size = New System.Drawing.Size(118, 20)
-        Me.cmbDOSlot.TabIndex = 108
+        Me.cmbSlot.Items.AddRange(New Object() {"1", "2", "3", "4", "5", "6", "7"})
+        Me.cmbSlot.Location = New System.Drawing.Point(140, 17)
+        Me.cmbSlot.Name = "cmbSlot"
+        Me.cmbSlot.Size = New System.Drawing.Size(118, 20)
+        Me.cmbSlot.TabIndex = 108
         '
         'label3
         '
@@ -245,7 +245,7 @@ Partial Class Form1
         Me.Controls.Add(Me.btnWrite)
         Me.Controls.Add(Me.txtValue)
         Me.Controls.Add(Me.txtTotalCH)
-        Me.Controls.Add(Me.cmbDOSlot)
+        Me.Controls.Add(Me.cmbSlot)
         Me.Controls.Add(Me.label3)
         Me.Controls.Add(Me.label2)
         Me.Controls.Add(Me.label1)
@@ -273,7 +273,7 @@ Partial Class Form1
     Private WithEvents btnWrite As System.Windows.Forms.Button
     Private WithEvents txtValue As System.Windows.Forms.TextBox
     Private WithEvents txtTotalCH As System.Windows.Forms.TextBox
-    Private WithEvents cmbDOSlot As System.Windows.Forms.ComboBox
+    Private WithEvents cmbSlot As System.Windows.Forms.ComboBox
     Private WithEvents label3 As System.Windows.Forms.Label
     Private WithEvents label2 As System.Windows.Forms.Label
     Private WithEvents label1 As System.Windows.Forms.Label

@@ -11,7 +11,7 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Index 3 selects item "4", so slot 4 is the default.
-        cmbDOSlot.SelectedIndex = 3
+        cmbSlot.SelectedIndex = 3
     End Sub
 
     ''' <summary>
@@ -20,7 +20,7 @@ Public Class Form1
     ''' catches it. The AO value parse follows the current culture's decimal separator.
     ''' </summary>
     Private Sub GetTxtValue()
-        iSlot = Convert.ToInt32(cmbDOSlot.Text)
+        iSlot = Convert.ToInt32(cmbSlot.Text)
 
         iCurrentCh = Convert.ToInt32(txtCurrentCH.Text)
 
@@ -32,7 +32,7 @@ Public Class Form1
     Private Sub btnReadPower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadPower.Click
         Dim ErrCode As UInteger
         Dim fPOnValue As Single
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         ' This runs before UART.Open, so a parse exception leaves no handle open.
@@ -40,8 +40,8 @@ Public Class Form1
 
         ' Starts at 0, so a failed read shows 0 rather than an earlier value.
         fPOnValue = 0
-        idx = UART.Open("")
-        result = PAC_IO.ReadModulePowerOnValueAO(idx, iSlot, iCurrentCh, iTotalCh, fPOnValue)
+        hPort = UART.Open("")
+        result = PAC_IO.ReadModulePowerOnValueAO(hPort, iSlot, iCurrentCh, iTotalCh, fPOnValue)
 
         If result = False Then
             ' The error is read before UART.Close, so it belongs to the failed call.
@@ -51,7 +51,7 @@ Public Class Form1
         End If
 
         ' The handle is closed whether or not the call failed.
-        UART.Close(idx)
+        UART.Close(hPort)
 
         ' This is set even after a failed read, following the error box.
         txtRead.Text = "Read PowerOn ValueAO: " + fPOnValue.ToString
@@ -59,128 +59,128 @@ Public Class Form1
 
     Private Sub btnWritePower_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWritePower.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
-        result = PAC_IO.WriteModulePowerOnValueAO(idx, iSlot, iCurrentCh, iTotalCh, fValue)
+        hPort = UART.Open("")
+        result = PAC_IO.WriteModulePowerOnValueAO(hPort, iSlot, iCurrentCh, iTotalCh, fValue)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 
     Private Sub btnReadSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReadSafe.Click
         Dim ErrCode As UInteger
         Dim fSafeValue As Single
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
         fSafeValue = 0
-        idx = UART.Open("")
-        result = PAC_IO.ReadModuleSafeValueAO(idx, iSlot, iCurrentCh, iTotalCh, fSafeValue)
+        hPort = UART.Open("")
+        result = PAC_IO.ReadModuleSafeValueAO(hPort, iSlot, iCurrentCh, iTotalCh, fSafeValue)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
 
         txtRead.Text = "Read Safe ValueAO: " + fSafeValue.ToString
     End Sub
 
     Private Sub btnWriteSafe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWriteSafe.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
-        result = PAC_IO.WriteModuleSafeValueAO(idx, iSlot, iCurrentCh, iTotalCh, fValue)
+        hPort = UART.Open("")
+        result = PAC_IO.WriteModuleSafeValueAO(hPort, iSlot, iCurrentCh, iTotalCh, fValue)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 
     Private Sub btnWrite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
-        result = PAC_IO.WriteAO(idx, iSlot, iCurrentCh, iTotalCh, fValue)
+        hPort = UART.Open("")
+        result = PAC_IO.WriteAO(hPort, iSlot, iCurrentCh, iTotalCh, fValue)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 
     Private Sub btnRead_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRead.Click
         Dim ErrCode As UInteger
         ' This local hides the field, so reading does not change the value later writes send.
         Dim fValue As Single
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
         fValue = 0
-        idx = UART.Open("")
-        result = PAC_IO.ReadAO(idx, iSlot, iCurrentCh, iTotalCh, fValue)
+        hPort = UART.Open("")
+        result = PAC_IO.ReadAO(hPort, iSlot, iCurrentCh, iTotalCh, fValue)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
 
         txtRead.Text = "Read AO: " + fValue.ToString
     End Sub
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
+        hPort = UART.Open("")
         ' Writes 0 to the channel directly, ignoring txtValue. The box is reset to "0" below even
         ' if the write fails.
-        result = PAC_IO.WriteAO(idx, iSlot, iCurrentCh, iTotalCh, 0)
+        result = PAC_IO.WriteAO(hPort, iSlot, iCurrentCh, iTotalCh, 0)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
 
         txtValue.Text = "0"
     End Sub
 
     Private Sub btnCfgWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCfgWDT.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
         Dim iValue As Integer
 
@@ -189,76 +189,76 @@ Public Class Form1
         ' The timeout is in 0.1 s units, so the default 50 means 5.0 s.
         iValue = Convert.ToInt32(txtbWTDTimeout.Text)
 
-        idx = UART.Open("")
-        result = PAC_IO.SetModuleWDTConfig(idx, iSlot, 1, iValue, 0)
+        hPort = UART.Open("")
+        result = PAC_IO.SetModuleWDTConfig(hPort, iSlot, 1, iValue, 0)
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 
     Private Sub btnGetWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetWDT.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
-        Dim iValue As Integer
+        Dim iStatus As Integer
         Dim siEanble As Short
-        Dim iOption As Integer
+        Dim iTimeout As Integer
 
         GetTxtValue()
 
-        iValue = 0
-        iOption = 0
+        iStatus = 0
+        iTimeout = 0
         siEanble = 0
 
-        idx = UART.Open("")
-        result = PAC_IO.GetModuleWDTConfig(idx, iSlot, siEanble, iOption, iValue)
+        hPort = UART.Open("")
+        result = PAC_IO.GetModuleWDTConfig(hPort, iSlot, siEanble, iTimeout, iStatus)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
 
-        txtbWTDTimeout.Text = iOption.ToString
+        txtbWTDTimeout.Text = iTimeout.ToString
     End Sub
 
     Private Sub btnRestWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRestWDT.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
-        result = PAC_IO.ResetModuleWDT(idx, iSlot)
+        hPort = UART.Open("")
+        result = PAC_IO.ResetModuleWDT(hPort, iSlot)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 
     Private Sub btnRefreshWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRefreshWDT.Click
         Dim ErrCode As UInteger
-        Dim idx As IntPtr
+        Dim hPort As IntPtr
         Dim result As Boolean
 
         GetTxtValue()
 
-        idx = UART.Open("")
-        result = PAC_IO.RefreshModuleWDT(idx, iSlot)
+        hPort = UART.Open("")
+        result = PAC_IO.RefreshModuleWDT(hPort, iSlot)
 
         If result = False Then
             ErrCode = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString + Chr(10) + "Error Code: " + "0x" + ErrCode.ToString("X"))
         End If
 
-        UART.Close(idx)
+        UART.Close(hPort)
     End Sub
 End Class
