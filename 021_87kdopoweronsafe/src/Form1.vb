@@ -192,16 +192,16 @@ Partial Public Class Form1
     Private Sub btnGetWDT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGetWDT.Click
         Dim lhUart As IntPtr
 
-        Dim iStartWDT As Integer = 0
+        Dim iStatus As Integer = 0
         Dim iTimeout As Integer = 0
-        Dim iEffectiveAoSafe As Short = 0
+        Dim iEnable As Short = 0
 
         'get text box value
         GetTextValue()
 
         lhUart = UART.Open("")
 
-        If (Not (PAC_IO.GetModuleWDTConfig(lhUart, iSlot, iEffectiveAoSafe, iTimeout, iStartWDT))) Then
+        If (Not (PAC_IO.GetModuleWDTConfig(lhUart, iSlot, iEnable, iTimeout, iStatus))) Then
             Dim lErrCode As UInteger = ErrHandling.GetLastError()
             MessageBox.Show(CType(lErrCode, ErrCode).ToString & vbLf & "Error Code: 0x" & lErrCode.ToString("X"))
         End If
