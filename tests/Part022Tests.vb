@@ -32,7 +32,7 @@ Public Class Part022Tests
         Rack.Write(2, "AI7", -2)
         Pick("cboSlot", 2)
         Pick("cboType0", 2)    ' +/- 2.5 V
-        Click("btnAIHex")
+        Click("btnAI")
         Assert.That({Text("txtAI0"), Text("txtAI7"), Text("txtAI8")}, [Is].EqualTo({"1.500", "-2.000", ""}))
     End Sub
 
@@ -43,7 +43,7 @@ Public Class Part022Tests
         Rack.Write(2, "AI15", 0.25)
         Pick("cboSlot", 2)
         Pick("cboType0", 2)
-        Click("btnAIHex")
+        Click("btnAI")
         Assert.That({Text("txtAI3"), Text("txtAI15")}, [Is].EqualTo({"ReadAI Error = -3", "0.250"}))
     End Sub
 

@@ -32,7 +32,7 @@ Partial Class Form1
         Me.lbVer = New System.Windows.Forms.Label()
         Me.label2 = New System.Windows.Forms.Label()
         Me.btnExit = New System.Windows.Forms.Button()
-        Me.btnAIHex = New System.Windows.Forms.Button()
+        Me.btnAI = New System.Windows.Forms.Button()
         Me.txtAI15 = New System.Windows.Forms.TextBox()
         Me.txtAI14 = New System.Windows.Forms.TextBox()
         Me.txtAI13 = New System.Windows.Forms.TextBox()
@@ -164,13 +164,13 @@ Partial Class Form1
         Me.btnExit.TabIndex = 374
         Me.btnExit.Text = "Exit"
         '
-        'btnAIHex
+        'btnAI
         '
-        Me.btnAIHex.Location = New System.Drawing.Point(379, 112)
-        Me.btnAIHex.Name = "btnAIHex"
-        Me.btnAIHex.Size = New System.Drawing.Size(83, 29)
-        Me.btnAIHex.TabIndex = 373
-        Me.btnAIHex.Text = "Read AI "
+        Me.btnAI.Location = New System.Drawing.Point(379, 112)
+        Me.btnAI.Name = "btnAI"
+        Me.btnAI.Size = New System.Drawing.Size(83, 29)
+        Me.btnAI.TabIndex = 373
+        Me.btnAI.Text = "Read AI "
         '
         'txtAI15
         '
@@ -449,7 +449,7 @@ Partial Class Form1
         Me.Controls.Add(Me.lbVer)
         Me.Controls.Add(Me.label2)
         Me.Controls.Add(Me.btnExit)
-        Me.Controls.Add(Me.btnAIHex)
+        Me.Controls.Add(Me.btnAI)
         Me.Controls.Add(Me.txtAI15)
         Me.Controls.Add(Me.txtAI14)
         Me.Controls.Add(Me.txtAI13)
@@ -503,7 +503,7 @@ Partial Class Form1
     Private WithEvents lbVer As System.Windows.Forms.Label
     Private WithEvents label2 As System.Windows.Forms.Label
     Private WithEvents btnExit As System.Windows.Forms.Button
-    Private WithEvents btnAIHex As System.Windows.Forms.Button
+    Private WithEvents btnAI As System.Windows.Forms.Button
     Private WithEvents txtAI15 As System.Windows.Forms.TextBox
     Private WithEvents txtAI14 As System.Windows.Forms.TextBox
     Private WithEvents txtAI13 As System.Windows.Forms.TextBox

@@ -9,7 +9,6 @@ Public Class Form1
     Private Shared slotIndex As Int16 = 0
     Private Sub cboSlot_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSlot.SelectedIndexChanged
         Dim ret As Integer = -1
-        Dim ver1, ver2, Ver3 As Int16
         Dim jumperStr(1) As String
 
         jumperStr(0) = "Differential"
@@ -20,12 +19,9 @@ Public Class Form1
             ' slotIndex changes only when Init succeeds. After a failure, reads keep using the
             ' last good slot.
             slotIndex = cboSlot.SelectedIndex
-            Ver3 = LibVersion()
-            lbVer.Text = Ver3.ToString("X")
-            ver1 = FirmwareVer_L1(slotIndex)
-            lbFirm1.Text = ver1.ToString
-            ver2 = FirmwareVer_L2(slotIndex)
-            lbFirm2.Text = ver2.ToString
+            lbVer.Text = LibVersion().ToString("X")
+            lbFirm1.Text = FirmwareVer_L1(slotIndex).ToString
+            lbFirm2.Text = FirmwareVer_L2(slotIndex).ToString
             jumper = SingleEndJumper(slotIndex)
             ' SingleEndJumper's result indexes jumperStr directly, so it is read as 0 =
             ' differential and 1 = single-ended.
@@ -47,30 +43,30 @@ Public Class Form1
         lbOffset.Text = offsetvalue.ToString
     End Sub
 
-    Private Sub btnAIHex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAIHex.Click
-        Dim txtAO(15) As TextBox
+    Private Sub btnAI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAI.Click
+        Dim txtAI(15) As TextBox
         Dim data As Single = 0
         Dim ch As Int16
         Dim ret As Int16
 
-        txtAO(0) = txtAI0
-        txtAO(1) = txtAI1
-        txtAO(2) = txtAI2
-        txtAO(3) = txtAI3
-        txtAO(4) = txtAI4
-        txtAO(5) = txtAI5
-        txtAO(6) = txtAI6
-        txtAO(7) = txtAI7
-        txtAO(8) = txtAI8
-        txtAO(9) = txtAI9
-        txtAO(10) = txtAI10
-        txtAO(11) = txtAI11
-        txtAO(12) = txtAI12
-        txtAO(13) = txtAI13
-        txtAO(14) = txtAI14
-        txtAO(15) = txtAI15
+        txtAI(0) = txtAI0
+        txtAI(1) = txtAI1
+        txtAI(2) = txtAI2
+        txtAI(3) = txtAI3
+        txtAI(4) = txtAI4
+        txtAI(5) = txtAI5
+        txtAI(6) = txtAI6
+        txtAI(7) = txtAI7
+        txtAI(8) = txtAI8
+        txtAI(9) = txtAI9
+        txtAI(10) = txtAI10
+        txtAI(11) = txtAI11
+        txtAI(12) = txtAI12
+        txtAI(13) = txtAI13
+        txtAI(14) = txtAI14
+        txtAI(15) = txtAI15
         ' Single-ended wiring reads 16 channels and differential reads 8. maxCh must stay at 16 or
-        ' below, since txtAO has only 16 boxes.
+        ' below, since txtAI has only 16 boxes.
         If jumper = 1 Then
             maxCh = 16
         Else
@@ -81,10 +77,10 @@ Public Class Form1
             ret = ReadAI(slotIndex, ch, gain, data)
             If ret = 0 Then
                 ' Shows three decimals, e.g. 1.23456 becomes "1.235".
-                txtAO(ch).Text = data.ToString("F03")
+                txtAI(ch).Text = data.ToString("F03")
             Else
                 ' A failing channel shows its code, and the other channels are still read.
-                txtAO(ch).Text = "ReadAI Error = " + ret.ToString
+                txtAI(ch).Text = "ReadAI Error = " + ret.ToString
             End If
         Next
     End Sub
