@@ -18,7 +18,7 @@ Public Class Form1
 
         'write DO module 1
         Dim Slot As Integer
-        Dim Start_Channel As Integer
+        Dim Total_Channel As Integer
         Dim hComm As IntPtr
         Dim Result As Boolean
         Dim Value As UInteger
@@ -27,9 +27,7 @@ Public Class Form1
         ' accepts typed text outside 0 to 7.
         Try
             Slot = CInt(Me.cmbSlot.Text)
-            ' This is passed as the channel argument, though the field is labelled as the total
-            ' channel count (default 16).
-            Start_Channel = CInt(Me.txtChannel.Text)
+            Total_Channel = CInt(Me.txtChannel.Text)
             ' Parses hex text; for example, "1F" gives 31. Empty or non-hex text, or more than
             ' eight hex digits, is reported below.
             Value = Convert.ToUInt32(Me.txtValue.Text, 16)
@@ -39,7 +37,7 @@ Public Class Form1
         End Try
 
         hComm = PACNET.UART.Open("")
-        Result = WriteDO(hComm, Slot, Start_Channel, Value)
+        Result = WriteDO(hComm, Slot, Total_Channel, Value)
         UART.Close(hComm)
 
         If Result = False Then
@@ -54,7 +52,7 @@ Public Class Form1
         'write DO module 2
         Try
             Slot = CInt(Me.cmbSlot2.Text)
-            Start_Channel = CInt(Me.txtChannel2.Text)
+            Total_Channel = CInt(Me.txtChannel2.Text)
             Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -62,7 +60,7 @@ Public Class Form1
         End Try
 
         ' Module 2 gets a zero handle, not the UART handle opened for module 1.
-        Result = WriteDO(0, Slot, Start_Channel, Value)
+        Result = WriteDO(0, Slot, Total_Channel, Value)
         If Result = False Then
             Dim ErrCode As UInteger = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
@@ -75,13 +73,13 @@ Public Class Form1
 
         'write DO module 1
         Dim Slot As Integer
-        Dim Start_Channel As Integer
+        Dim Total_Channel As Integer
         Dim hComm As IntPtr
         Dim Result As Boolean
 
         Try
             Slot = CInt(Me.cmbSlot.Text)
-            Start_Channel = CInt(Me.txtChannel.Text)
+            Total_Channel = CInt(Me.txtChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return
@@ -89,7 +87,7 @@ Public Class Form1
 
         hComm = PACNET.UART.Open("")
         ' Clear is the same write with a value of zero; the value box is not read.
-        Result = WriteDO(hComm, Slot, Start_Channel, 0)
+        Result = WriteDO(hComm, Slot, Total_Channel, 0)
         UART.Close(hComm)
 
         If Result = False Then
@@ -102,13 +100,13 @@ Public Class Form1
         'write DO module 2
         Try
             Slot = CInt(Me.cmbSlot2.Text)
-            Start_Channel = CInt(Me.txtChannel2.Text)
+            Total_Channel = CInt(Me.txtChannel2.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return
         End Try
 
-        Result = WriteDO(0, Slot, Start_Channel, 0)
+        Result = WriteDO(0, Slot, Total_Channel, 0)
 
         If Result = False Then
             Dim ErrCode As UInteger = ErrHandling.GetLastError()
@@ -122,14 +120,14 @@ Public Class Form1
     Private Sub btnWrite_MF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnWrite_MF.Click
         'write DO module 1
         Dim Slot As Integer
-        Dim Start_Channel As Integer
+        Dim Total_Channel As Integer
         Dim hComm As IntPtr
         Dim Result As Boolean
         Dim Value As UInteger
 
         Try
             Slot = CInt(Me.cmbSlot.Text)
-            Start_Channel = CInt(Me.txtChannel.Text)
+            Total_Channel = CInt(Me.txtChannel.Text)
             Value = Convert.ToUInt32(Me.txtValue.Text, 16)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
@@ -138,7 +136,7 @@ Public Class Form1
 
         hComm = PACNET.UART.Open("")
         ' Only module 1 uses WriteDO_MF; module 2 below still goes through WriteDO.
-        Result = WriteDO_MF(hComm, Slot, Start_Channel, Value)
+        Result = WriteDO_MF(hComm, Slot, Total_Channel, Value)
         UART.Close(hComm)
 
         If Result = False Then
@@ -151,14 +149,14 @@ Public Class Form1
         'write DO module 2
         Try
             Slot = CInt(Me.cmbSlot2.Text)
-            Start_Channel = CInt(Me.txtChannel2.Text)
+            Total_Channel = CInt(Me.txtChannel2.Text)
             Value = Convert.ToUInt32(Me.txtValue2.Text, 16)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return
         End Try
 
-        Result = WriteDO(0, Slot, Start_Channel, Value)
+        Result = WriteDO(0, Slot, Total_Channel, Value)
         If Result = False Then
             Dim ErrCode As UInteger = ErrHandling.GetLastError()
             MessageBox.Show(CType(ErrCode, PACNET.ErrCode).ToString & vbLf & _
@@ -171,20 +169,20 @@ Public Class Form1
 
         'write DO module 1
         Dim Slot As Integer
-        Dim Start_Channel As Integer
+        Dim Total_Channel As Integer
         Dim hComm As IntPtr
         Dim Result As Boolean
 
         Try
             Slot = CInt(Me.cmbSlot.Text)
-            Start_Channel = CInt(Me.txtChannel.Text)
+            Total_Channel = CInt(Me.txtChannel.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return
         End Try
 
         hComm = PACNET.UART.Open("")
-        Result = WriteDO_MF(hComm, Slot, Start_Channel, 0)
+        Result = WriteDO_MF(hComm, Slot, Total_Channel, 0)
         UART.Close(hComm)
 
         If Result = False Then
@@ -197,13 +195,13 @@ Public Class Form1
         'write DO module 2
         Try
             Slot = CInt(Me.cmbSlot2.Text)
-            Start_Channel = CInt(Me.txtChannel2.Text)
+            Total_Channel = CInt(Me.txtChannel2.Text)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
             Return
         End Try
 
-        Result = WriteDO(0, Slot, Start_Channel, 0)
+        Result = WriteDO(0, Slot, Total_Channel, 0)
 
         If Result = False Then
             Dim ErrCode As UInteger = ErrHandling.GetLastError()
