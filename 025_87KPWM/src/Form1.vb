@@ -14,7 +14,7 @@ Public Class Form1
     ''' EnablePWM sends nothing while this is False. It is set True on Activated, so check-state
     ''' changes made before the form is shown are ignored.
     ''' </summary>
-    Private Shared Byactivated As Boolean = False
+    Private Shared bActivated As Boolean = False
 
     Private Sub btnSavePWM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePWM.Click
         hPort = UART.Open("")
@@ -60,19 +60,19 @@ Public Class Form1
                 If EnableStatus(i) = 1 Then
                     lbPWM(i).Text = "ON"
                     lbPWM(i).BackColor = Color.Red
-                    ' Clearing Byactivated stops EnablePWM from writing to the module while the
+                    ' Clearing bActivated stops EnablePWM from writing to the module while the
                     ' check box is only being updated to match what was read back.
-                    Byactivated = False
+                    bActivated = False
                     ckEnPWM(i).Checked = True
                     pwmStartBit(i) = 1
-                    Byactivated = True
+                    bActivated = True
                 Else
                     lbPWM(i).Text = "OFF"
                     lbPWM(i).BackColor = Color.Gray
-                    Byactivated = False
+                    bActivated = False
                     ckEnPWM(i).Checked = False
                     pwmStartBit(i) = 0
-                    Byactivated = True
+                    bActivated = True
                 End If
 
                 If PWMIOStatus(i) = 1 Then
@@ -153,7 +153,7 @@ Public Class Form1
     End Sub
 
     Private Sub EnablePWM(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ckEnPWM0.CheckStateChanged, ckEnPWM1.CheckStateChanged, ckEnPWM2.CheckStateChanged, ckEnPWM3.CheckStateChanged, ckEnPWM4.CheckStateChanged, ckEnPWM5.CheckStateChanged, ckEnPWM6.CheckStateChanged, ckEnPWM7.CheckStateChanged
-        If Byactivated = True Then
+        If bActivated = True Then
             Dim chIndex As Int16 = Int16.Parse(CType(sender, CheckBox).Tag.ToString)
             Dim bRet As Boolean = False
             Dim chk As CheckBox = CType(sender, CheckBox)
@@ -166,7 +166,7 @@ Public Class Form1
             For i As Int32 = 0 To 7
                 ' Packs the eight channel flags into one mask with channel i at bit i. For
                 ' example, channels 0 and 2 on gives 1 + 4 = 5.
-                pwm_start += CType(pwmStartBit(i) << (i And 7), Int16)
+                pwm_start += pwmStartBit(i) << i
             Next
 
             hPort = UART.Open("")
@@ -190,6 +190,6 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
-        Byactivated = True
+        bActivated = True
     End Sub
 End Class
