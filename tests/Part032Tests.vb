@@ -9,7 +9,7 @@ Public Class Part032Tests
         Find(Of ComboBox)(name).SelectedIndex = index
     End Sub
 
-    ' The Start, Stop and Exit buttons are on the scan tab.
+    ' The Start, Save and Exit buttons are on the scan tab.
     Private Sub ShowScanTab()
         Find(Of TabControl)("tb14w").SelectedIndex = 1
         Application.DoEvents()
@@ -68,11 +68,11 @@ Public Class Part032Tests
     End Sub
 
     <Test>
-    Public Sub StopSavesTheSamplesAsCsvBesideTheProgram()
+    Public Sub SaveWritesTheSamplesAsCsvBesideTheProgram()
         Dim folder As String = Path.GetDirectoryName(Path.GetFullPath(Environment.GetCommandLineArgs()(0)))
         SetScan("5")
         Click("btnStart")
-        Click("btnStop")
+        Click("btnSave")
         Dim saved() As String = Directory.GetFiles(folder, "SampleData*.csv")
         Try
             Assert.That(saved, Has.Length.EqualTo(1))

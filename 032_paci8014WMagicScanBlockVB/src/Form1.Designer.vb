@@ -85,7 +85,7 @@ Partial Class Form1
 		Me.label10 = New System.Windows.Forms.Label()
 		Me.btnExit = New System.Windows.Forms.Button()
 		Me.lstData = New System.Windows.Forms.ListBox()
-		Me.btnStop = New System.Windows.Forms.Button()
+		Me.btnSave = New System.Windows.Forms.Button()
 		Me.lstMsg = New System.Windows.Forms.ListBox()
 		Me.tbScan = New System.Windows.Forms.TabPage()
 		Me.btnStart = New System.Windows.Forms.Button()
@@ -921,13 +921,13 @@ Partial Class Form1
 		Me.lstData.Size = New System.Drawing.Size(250, 306)
 		Me.lstData.TabIndex = 575
 		' 
-		' btnStop
+		' btnSave
 		' 
-		Me.btnStop.Location = New System.Drawing.Point(3, 32)
-		Me.btnStop.Name = "btnStop"
-		Me.btnStop.Size = New System.Drawing.Size(145, 29)
-		Me.btnStop.TabIndex = 573
-		Me.btnStop.Text = "Save Data to file"
+		Me.btnSave.Location = New System.Drawing.Point(3, 32)
+		Me.btnSave.Name = "btnSave"
+		Me.btnSave.Size = New System.Drawing.Size(145, 29)
+		Me.btnSave.TabIndex = 573
+		Me.btnSave.Text = "Save Data to file"
 		' 
 		' lstMsg
 		' 
@@ -947,7 +947,7 @@ Partial Class Form1
 		Me.tbScan.Controls.Add(Me.label8)
 		Me.tbScan.Controls.Add(Me.lstData)
 		Me.tbScan.Controls.Add(Me.lstMsg)
-		Me.tbScan.Controls.Add(Me.btnStop)
+		Me.tbScan.Controls.Add(Me.btnSave)
 		Me.tbScan.Controls.Add(Me.btnStart)
 		Me.tbScan.Location = New System.Drawing.Point(4, 25)
 		Me.tbScan.Name = "tbScan"
@@ -1040,7 +1040,7 @@ Partial Class Form1
 	Private WithEvents label10 As System.Windows.Forms.Label
 	Private WithEvents btnExit As System.Windows.Forms.Button
 	Private WithEvents lstData As System.Windows.Forms.ListBox
-	Private WithEvents btnStop As System.Windows.Forms.Button
+	Private WithEvents btnSave As System.Windows.Forms.Button
 	Private WithEvents lstMsg As System.Windows.Forms.ListBox
 	Private WithEvents tbScan As System.Windows.Forms.TabPage
 	Private WithEvents btnStart As System.Windows.Forms.Button

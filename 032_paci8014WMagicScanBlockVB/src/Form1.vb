@@ -61,10 +61,10 @@ Partial Public Class Form1
 		' reads the clock separately.
 		Dim fmt As String = "{0:00}_{1:00}_{2:00}_{3:00}_{4:00}"
 		Dim tmpAI As Single
-		Dim tmpfileName As String = [String].Format(fmt, System.DateTime.Now.Month, _
+		Dim timeStamp As String = [String].Format(fmt, System.DateTime.Now.Month, _
 		 System.DateTime.Now.Day, System.DateTime.Now.Hour, System.DateTime.Now.Minute, System.DateTime.Now.[Second])
-		Dim fname As String = GetAppPath() + "\SampleData" + tmpfileName + ".csv"
-		Dim instr As String = String.Empty
+		Dim fname As String = GetAppPath() + "\SampleData" + timeStamp + ".csv"
+		Dim row As String = String.Empty
 		Dim sw As New StreamWriter(fname, False, System.Text.Encoding.Default)
 		tmpAI = 0.0F
 		Dim i As Integer = 0
@@ -75,16 +75,15 @@ Partial Public Class Form1
 			' written by the WriteLine after the loop.
 			If i Mod scanChCount = 0 Then
 				If i <> 0 Then
-					sw.WriteLine(instr)
+					sw.WriteLine(row)
 				End If
-				instr = i.ToString() + "," + tmpAI.ToString()
+				row = i.ToString() + "," + tmpAI.ToString()
 			Else
-				instr = instr + "," + tmpAI.ToString()
+				row = row + "," + tmpAI.ToString()
 			End If
-			' Only the increment of i matters here; the Math.Max result is discarded.
-			Math.Max(System.Threading.Interlocked.Increment(i), i - 1)
+			i += 1
 		End While
-		sw.WriteLine(instr)
+		sw.WriteLine(row)
 		sw.Flush()
 		sw.Close()
 	End Sub
@@ -242,8 +241,8 @@ Partial Public Class Form1
 		' This is set only after every parse and call above succeeds.
 		ConfigFlag = True
 	End Sub
-	Private Sub btnStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-	 Handles btnStop.Click
+	Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+	 Handles btnSave.Click
 		SaveAI()
 	End Sub
 
