@@ -22,8 +22,7 @@ Public Class Form1
 
         While i < 8
             cboSlotIndex.Items.Add(slotStr(i))
-            ' Only the side effect counts: i goes up by one; the Math.Max result is discarded.
-            Math.Max(Threading.Interlocked.Increment(i), (i - 1))
+            i += 1
         End While
 
     End Sub
@@ -62,7 +61,7 @@ Public Class Form1
                     ' channels and the DIO read on this tick.
                     timer1.Enabled = False
                 End Try
-                Math.Max(Threading.Interlocked.Increment(i), (i - 1))
+                i += 1
             End While
 
             Try
